@@ -1,0 +1,434 @@
+Option Explicit On
+
+Imports System.Runtime.InteropServices
+Imports System.Security.Permissions
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports Microsoft.Win32
+Imports System.Reflection
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+    Private WithEvents label29 As System.Windows.Forms.Label
+    Private WithEvents cob_Language As System.Windows.Forms.ComboBox
+    Private WithEvents cb_DenyProgressDisplaying As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_Modified As System.Windows.Forms.CheckBox
+    Private WithEvents tabPage8 As System.Windows.Forms.TabPage
+    Private WithEvents b_CommandTurnOnOff As System.Windows.Forms.Button
+    Private WithEvents l_CommandsListC As System.Windows.Forms.Label
+    Private WithEvents b_CommandsRefresh As System.Windows.Forms.Button
+    Private WithEvents listView1 As System.Windows.Forms.ListView
+    Private WithEvents ch_ID As System.Windows.Forms.ColumnHeader
+    Private WithEvents ch_State As System.Windows.Forms.ColumnHeader
+    Private WithEvents ch_Name As System.Windows.Forms.ColumnHeader
+    Private WithEvents ch_AdobeName As System.Windows.Forms.ColumnHeader
+    Private WithEvents b_CommandExecute As System.Windows.Forms.Button
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Private WithEvents b_IOSave As System.Windows.Forms.Button
+    Private WithEvents b_IOLoad As System.Windows.Forms.Button
+    Private WithEvents b_ioBrowse2 As System.Windows.Forms.Button
+    Private WithEvents b_ioBrowse1 As System.Windows.Forms.Button
+    Private WithEvents t_ioFileDst As System.Windows.Forms.TextBox
+    Private WithEvents t_ioFileSrc As System.Windows.Forms.TextBox
+    Private WithEvents t_ioRegDst As System.Windows.Forms.TextBox
+    Private WithEvents t_ioRegSrc As System.Windows.Forms.TextBox
+    Private WithEvents label33 As System.Windows.Forms.Label
+    Private WithEvents label34 As System.Windows.Forms.Label
+    Private WithEvents label32 As System.Windows.Forms.Label
+    Private WithEvents label31 As System.Windows.Forms.Label
+    Private WithEvents rb_IOFile As System.Windows.Forms.RadioButton
+    Private WithEvents rb_IORegistry As System.Windows.Forms.RadioButton
+    Private WithEvents label30 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' Case-insensitive comparison, so property names from the viewer match regardless of letter
+    ''' case.
+    ''' </summary>
+    Function StrCompare(ByVal str1 As String, ByVal str2 As String) As Boolean
+        StrCompare = (String.Compare(str1, str2, True) = 0)
+        ' If strings are equal, Compare returns 0
+    End Function
+
+    Sub ShowErrorMessage(ByVal HResult As Int32)
+        Dim errText As String = ""
+        ' Zero means success, so there is nothing to report.
+        If HResult = 0 Then Exit Sub
+
+        Try
+            AxCoPDFXCview1.GetTextFromResult(HResult, errText)
+            MessageBox.Show(errText)
+        Catch ex As Exception
+            ' A failure in the lookup itself still shows a message instead of letting the
+            ' exception escape.
+            MessageBox.Show("Error in GetTextFromResult")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The high nibble is the major number and the low nibble the minor, e.g. &amp;H17 (23) gives
+    ''' "1.7". Values outside &amp;HA..&amp;H19 give "&lt;Unrecognized&gt;".
+    ''' </summary>
+    Function GetVersionStr(ByVal nVersion As Int32) As String
+        If (nVersion >= &HA) And (nVersion <= &H19) Then
+            Return CStr(System.Convert.ToInt32(nVersion >> 4)) + "." + _
+                    CStr(System.Convert.ToInt32(nVersion And &HF))
+        End If
+        Return "<Unrecognized>"
+    End Function
+
+    Function GetTextFromLayout(ByVal iLayout As String) As String
+        Dim i As Int32
+        ' The loop is bounded by the value array but indexes the name array, so the name array
+        ' must be at least as long.
+        For i = 0 To aPagesLayoutInfoValue.Length - 1
+            If aPagesLayoutInfoValue(i) = iLayout Then
+                Return (aPagesLayoutInfoName(i))
+            End If
+        Next
+        ' An unknown layout leaves the combo box empty.
+        Return ""
+    End Function
+
+    Function GetTextFromZoom(ByVal iZoom As String) As String
+        Dim i As Int32
+        ' The loop is bounded by the name array but indexes the value array, so the value array
+        ' must be at least as long.
+        For i = 0 To aPagesZoomName.Length - 1
+            If aPagesZoomValue(i) = iZoom Then
+                Return (aPagesZoomName(i))
+            End If
+        Next
+        ' An unknown zoom value is shown as it is.
+        Return (iZoom)
+    End Function
+
+    Sub OnPropertyChangedDocument(ByVal PName As String, ByVal pDocPropName As String, ByRef bHandled As Boolean)
+
+        ' The caller is always told the event was not consumed here.
+        bHandled = False
+        If Not ProcessOnParamChanged Then
+            Exit Sub
+        End If
+
+        ' A change of active document is treated like a FullUpdate, so every field below is
+        ' reloaded.
+        Dim bFullUpdated As Boolean = StrCompare(PName, "FullUpdate") Or g_bActiveDocChanged
+        Dim bDocPropChanged As Boolean = (pDocPropName <> "")
+        Dim pValue
+        If bFullUpdated Or
+            StrCompare(PName, "Documents.Count") Or
+            StrCompare(PName, "Documents.Active") Then
+            Dim pTotalDocs As Int32 = 0
+            AxCoPDFXCview1.GetDocumentsCount(pTotalDocs)
+            tb_ActiveDocs.Minimum = 1
+            tb_ActiveDocs.Maximum = pTotalDocs
+            l_totalOpened.Text = "Total Opened: " + pTotalDocs.ToString
+            If pTotalDocs > 1 Then
+                Dim pIndex As Int32 = 0
+                Try
+                    ' If the lookup throws, pIndex stays 0 and the track bar still moves, to
+                    ' position 1. The track bar is 1-based and the index is 0-based.
+                    AxCoPDFXCview1.GetDocumentIndex(g_nActiveDocID, pIndex)
+                Finally
+                    tb_ActiveDocs.Value = pIndex + 1
+                End Try
+            End If
+        End If
+
+        Dim nDocumentID As Int32 = g_nActiveDocID
+        ' Document IDs are positive, so 0 or less means no active document.
+        Dim bDocumentExist As Boolean = (nDocumentID > 0)
+
+        nud_GoToPage.Enabled = bDocumentExist
+        cob_PagesLayout.Enabled = bDocumentExist
+        cb_SelectPagesZoom.Enabled = bDocumentExist
+        cb_Bookmarks.Enabled = bDocumentExist
+        cb_Thumbnails.Enabled = bDocumentExist
+        cb_Layers.Enabled = bDocumentExist
+        cb_Fields.Enabled = bDocumentExist
+        cb_Fields.Enabled = bDocumentExist
+        cb_Comments.Enabled = bDocumentExist
+        cb_Options.Enabled = bDocumentExist
+        cb_PagesNavigation.Enabled = bDocumentExist
+        cb_PagesLayout.Enabled = bDocumentExist
+        cb_Launch.Enabled = bDocumentExist
+
+        ' Without a document, fields are reset and no document property is read.
+        If Not bDocumentExist Then
+            l_ID.Text = "ID: <None>"
+            l_FileName.Text = "File Name: <None>"
+            l_Version.Text = "Version: <Unknown>"
+            l_PagesCount.Text = "Pages Count: <None>"
+            l_CurrentPage.Text = "Current Page: <Unknown>"
+            cb_Modified.Enabled = False
+            cb_Modified.Checked = False
+            nud_GoToPage.Value = 1
+
+            t_Title.Text = ""
+            t_Author.Text = ""
+            t_Subject.Text = ""
+            t_Keywords.Text = ""
+            t_Producer.Text = ""
+            t_Creator.Text = ""
+            Exit Sub
+        End If
+
+        cb_Modified.Enabled = True
+
+        If bHandled Then Exit Sub
+
+        ' Only a full update or a document property change goes on to read properties.
+        If (Not bDocPropChanged) And (Not bFullUpdated) Then
+            Exit Sub
+        End If
+
+        If bFullUpdated Or StrCompare(pDocPropName, "ID") Then
+            l_ID.Text = "ID: " + nDocumentID.ToString
+            ' A single-property change updates only its own field and stops here. A full update
+            ' falls through every block below in order.
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        ' pValue is reset so that a failed read shows an empty value, not the one left by the
+        ' previous property.
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "FileName") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "FileName", pValue, 0)
+            Finally
+                ' The Finally blocks update the field even when the read throws, using whatever
+                ' pValue holds.
+                l_FileName.Text = "File Name: " + pValue.ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        If bFullUpdated Or StrCompare(pDocPropName, "Modified") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Modified", pValue, 0)
+            Finally
+                ' Any nonzero value counts as modified.
+                If (pValue <> 0) Then
+                    cb_Modified.Checked = True
+                Else
+                    cb_Modified.Checked = False
+                End If
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        If bFullUpdated Or StrCompare(pDocPropName, "Title") Then
+            pValue = ""
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Title", pValue, 0)
+            Finally
+                t_Title.Text = pValue.ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        If bFullUpdated Or StrCompare(pDocPropName, "Author") Then
+            pValue = ""
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Author", pValue, 0)
+            Finally
+                t_Author.Text = pValue.ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Subject") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Subject", pValue, 0)
+            Finally
+                t_Subject.Text = pValue.ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Keywords") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Keywords", pValue, 0)
+            Finally
+                t_Keywords.Text = pValue.ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Producer") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Producer", pValue, 0)
+            Finally
+                t_Producer.Text = pValue.ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Creator") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Creator", pValue, 0)
+            Finally
+                t_Creator.Text = pValue.ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Version") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Version", pValue, 0)
+            Finally
+                l_Version.Text = "Version: " + GetVersionStr(CType(pValue, Int32))
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Pages.Count") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Pages.Count", pValue, 0)
+            Finally
+                l_PagesCount.Text = "Pages Count: " + pValue.ToString()
+                ' Caps the Go To Page control at the document's page count.
+                nud_GoToPage.Maximum = Int32.Parse(CStr(pValue))
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Pages.Current") Then
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Pages.Current", pValue, 0)
+            Finally
+                ' The viewer's page number is 0-based, so 0 is shown as "Current Page: 1".
+                l_CurrentPage.Text = "Current Page: " + (Int32.Parse(CType(pValue, String)) + 1).ToString
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Pages.Layout") Then
+            ' Cleared first so a failed read leaves the box blank, not showing the old layout.
+            cob_PagesLayout.Text = ""
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Pages.Layout", pValue, 4)
+            Finally
+                ' The raw layout value is mapped to its display name. Zoom below is shown raw.
+                cob_PagesLayout.Text = GetTextFromLayout(CStr(pValue))
+            End Try
+            If Not bFullUpdated Then Exit Sub
+        End If
+
+        pValue = ""
+        If bFullUpdated Or StrCompare(pDocPropName, "Pages.Zoom") Then
+            cb_SelectPagesZoom.Text = ""
+            Try
+                AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Pages.Zoom", pValue, 4)
+            Finally
+                cb_SelectPagesZoom.Text = pValue.ToString
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Depth-first search by Name through nested containers. It returns the first match, or Nothing
+    ''' if there is none. containerObj is late-bound, so any object with a Controls collection
+    ''' works.
+    ''' </summary>
+    Function getControlFromName(ByRef containerObj As Object, ByVal name As String) As System.Windows.Forms.Control
+        Dim c As System.Windows.Forms.Control
+        Try
+            For Each c In containerObj.Controls
+                If c.Name = name Then Return c
+                If c.HasChildren Then
+                    Dim foundControl As System.Windows.Forms.Control
+                    foundControl = getControlFromName(c, name)
+                    If Not IsNothing(foundControl) Then
+                        Return foundControl
+                    End If
+                End If
+            Next
+        Catch e As Exception
+        End Try
+        Return Nothing
+    End Function
+
+    Private Sub OnProperyChangedView(ByVal pName As String)
+        Dim bDocumentExist As Boolean = (g_nActiveDocID > 0)
+        Dim cb_chkItem As CheckBox
+        Dim pObjType As Int32 = -1, pObjIndex As Int32 = -1
+        Dim pObjName As String = ""
+        ' A change of active document forces every checkbox to be refreshed, whatever property was
+        ' named.
+        If g_bActiveDocChanged Then
+            pName = "FullUpdate"
+        End If
+        If Not StrCompare(pName, "FullUpdate") Then
+            Try
+                AxCoPDFXCview1.GetViewObjectFromName(pName, pObjType, pObjIndex, pObjName)
+            Catch e As Exception
+                ' A name the viewer cannot resolve to a view object is ignored, and no checkbox
+                ' changes.
+                Exit Sub
+            End Try
+            Dim pPropValue
+            pPropValue = ""
+            Dim bChecked As Boolean
+            Try
+                AxCoPDFXCview1.GetProperty(pName, pPropValue, 0)
+            Finally
+                ' Only a value of 1 checks the box; anything else, including a failed read, clears
+                ' it.
+                If pPropValue = 1 Then
+                    bChecked = True
+                Else
+                    bChecked = False
+                End If
+            End Try
+            ' Checkboxes on tabPage3 follow the naming rule "cb_" plus the viewer object name. A
+            ' missing checkbox is skipped.
+            cb_chkItem = CType(getControlFromName(tabPage3, "cb_" + pObjName), CheckBox)
+            If Not IsNothing(cb_chkItem) Then
+                cb_chkItem.Checked = bChecked
+            End If
+        Else
+            ' fullUpdate
+            Dim j As Int32
+            For j = 0 To aBarName.Length - 1
+                ' Bars flagged OVT_Main are read at viewer level even with no document open. The
+                ' others need an active document.
+                Dim bDocPrefix As Boolean = ((aBarType(j) And OVT_Main) <> 0)
+                If (bDocPrefix Or bDocumentExist) Then
+                    cb_chkItem = CType(getControlFromName(tabPage3, "cb_" + aBarName(j)), CheckBox)
+                    Dim pPropValue = Nothing
+                    Try
+                        Dim strName As String = ""
+                        If Not bDocPrefix Then
+                            ' Non-main objects are addressed through the active document, e.g.
+                            ' with ID 3: Documents[#3].View.Bars["name"].Visible.
+                            strName = "Documents[#" & g_nActiveDocID & "]."
+                        End If
+                        ' Panes and bars live in separate collections, so the OVT_Pane flag picks
+                        ' the path.
+                        If ((aBarType(j) And OVT_Pane) <> 0) Then
+                            strName += ("View.Panes[" + ControlChars.Quote + aBarName(j) + ControlChars.Quote + "].Visible")
+                        Else
+                            strName += ("View.Bars[" + ControlChars.Quote + aBarName(j) + ControlChars.Quote + "].Visible")
+                        End If
+                        AxCoPDFXCview1.GetProperty(strName, pPropValue, 0)
+                    Finally
+                        If Int(pPropValue) = 1 Then
+                            cb_chkItem.Checked = True
+                        Else
+                            cb_chkItem.Checked = False
+                        End If
+                    End Try
+                End If
+            Next
+        End If
+    End Sub
+
+End Class
