@@ -431,4 +431,81 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>While False, the viewer's notifications leave the Document tab as it is.</summary>
+    Dim ProcessOnParamChanged As Boolean = True
+    ''' <summary>True while a change of the viewer's active document is handled.</summary>
+    Dim g_bActiveDocChanged As Boolean = False
+    ''' <summary>The viewer's active document; 0 while there is none.</summary>
+    Dim g_nActiveDocID As Int32 = 0
+
+    ' Flags of aBarType: OVT_Main for the viewer's own bars and panes, OVT_Pane for a pane.
+    Const OVT_Main As Int32 = 1
+    Const OVT_Pane As Int32 = 2
+    Dim aBarName() As String = {"Menu", "Tab", "Status", "File", "Standard", "RotateView", "Zoom", "Find", "CommentAndMarkup", "Promoting", "Properties", "Search",
+                                "Options", "PagesNavigation", "PagesLayout", "Launch",
+                                "Bookmarks", "Thumbnails", "Layers", "Fields", "Comments"}
+    Dim aBarType() As Int32 = {OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main, OVT_Main Or OVT_Pane,
+                               0, 0, 0, 0,
+                               OVT_Pane, OVT_Pane, OVT_Pane, OVT_Pane, OVT_Pane}
+
+    ' Page layouts as a PDF's /PageLayout names them, and the names shown for them.
+    Dim aPagesLayoutInfoValue() As String = {"SinglePage", "OneColumn", "TwoColumnLeft", "TwoColumnRight", "TwoPageLeft", "TwoPageRight"}
+    Dim aPagesLayoutInfoName() As String = {"Single Page", "One Column", "Two Columns, Odd Pages Left", "Two Columns, Odd Pages Right", "Two Pages, Odd Pages Left", "Two Pages, Odd Pages Right"}
+    Dim aPagesZoomName() As String = {"25%", "50%", "75%", "Actual Size", "125%", "150%", "200%", "400%"}
+    Dim aPagesZoomValue() As String = {"25", "50", "75", "100", "125", "150", "200", "400"}
+
+    ''' <summary>Calls the viewer; a failure shows the viewer's error text.</summary>
+    Sub ViewerCall(ByVal viewerAction As Action)
+        Try
+            viewerAction()
+        Catch ex As COMException
+            ShowErrorMessage(ex.ErrorCode)
+        End Try
+    End Sub
+
+    ''' <summary>Hands each of the viewer's notifications on to the Document and View tabs.</summary>
+    Private Sub AxCoPDFXCview1_OnPropertyChanged(ByVal sender As Object, ByVal e As AxPDFXCviewAxLib.PropertyChangeEventArgs) Handles AxCoPDFXCview1.OnPropertyChanged
+        If StrCompare(e.Name, "Documents.Active") Then
+            Dim pValue = 0
+            AxCoPDFXCview1.GetProperty("Documents.Active", pValue, 0)
+            g_nActiveDocID = pValue
+            g_bActiveDocChanged = True
+        End If
+        Try
+            OnPropertyChangedDocument(e.Name, e.DocPropName, False)
+            OnProperyChangedView(e.Name)
+        Finally
+            g_bActiveDocChanged = False
+        End Try
+    End Sub
+
+    Private Sub b_Browse_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_Browse.Click
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then t_OpenDocFileName.Text = openFileDialog1.FileName
+    End Sub
+
+    Private Sub b_OpenDoc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_OpenDoc.Click
+        Dim nFlags As Int32 = If(cb_OpenWithoutUI.Checked, AxPDFXCviewAxLib.AxCoPDFXCview.OpenFlag_NoUI, 0)
+        ViewerCall(Sub() AxCoPDFXCview1.OpenDocument(t_OpenDocFileName.Text, t_OpenDocPass.Text, 0, nFlags))
+    End Sub
+
+    Private Sub b_OpenDialog_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ViewerCall(AddressOf AxCoPDFXCview1.ShowOpenDialog)
+    End Sub
+
+    Private Sub b_CloseActDoc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_CloseActDoc.Click
+        ViewerCall(Sub() AxCoPDFXCview1.CloseDocument(g_nActiveDocID))
+    End Sub
+
+    Private Sub b_CloseAllDocs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_CloseAllDocs.Click
+        ViewerCall(AddressOf AxCoPDFXCview1.CloseAllDocuments)
+    End Sub
+
+    Private Sub tb_ActiveDocs_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles tb_ActiveDocs.Scroll
+        Dim nDocID As Int32
+        ViewerCall(Sub()
+                       AxCoPDFXCview1.GetDocumentID(tb_ActiveDocs.Value - 1, nDocID)
+                       AxCoPDFXCview1.SetProperty("Documents.Active", nDocID, 0)
+                   End Sub)
+    End Sub
+
 End Class

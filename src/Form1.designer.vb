@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -221,7 +222,7 @@ Partial Class Form1
         Me.tabControl1.Size = New System.Drawing.Size(427, 412)
         Me.tabControl1.SizeMode = System.Windows.Forms.TabSizeMode.FillToRight
         Me.tabControl1.TabIndex = 4
-        Me.tabControl1.Visible = False
+        Me.tabControl1.Visible = True
         '
         'tabPage1
         '

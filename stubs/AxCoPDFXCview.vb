@@ -1,0 +1,230 @@
+' STAND-IN, not the real viewer. The PDF viewer ActiveX control that Form1 hosts can't be had here
+' (no COM, no Windows), so this plain WinForms Control stands in for it, with the members that Form1
+' calls, in the shapes it calls them: results come back through ByRef arguments, and a failure throws
+' a COMException whose HRESULT GetTextFromResult turns into text. Documents are read with PdfPig.
+' Pages are not rendered: the control only lists the open documents.
+
+''' <summary>Raised for every change of a viewer property, e.g. "Documents.Active" or
+''' "Documents[#3].Title" (DocPropName "Title").</summary>
+Public Class PropertyChangeEventArgs
+    Inherits EventArgs
+    Public ReadOnly Name As String
+    Public ReadOnly DocPropName As String
+
+    Public Sub New(ByVal name As String, ByVal docPropName As String)
+        Me.Name = name
+        Me.DocPropName = docPropName
+    End Sub
+End Class
+
+Public Class AxCoPDFXCview
+    Inherits Control
+    Implements System.ComponentModel.ISupportInitialize
+
+    Public Const E_FILENOTFOUND As Int32 = &H80070002
+    Public Const E_INVALIDARG As Int32 = &H80070057
+    Public Const E_NOTPDF As Int32 = &H82000001
+    Public Const E_PASSWORD As Int32 = &H82000002
+    Public Const E_NODOCUMENT As Int32 = &H82000003
+    ''' <summary>OpenDocument flag: show no dialog of the viewer's own (no password prompt).</summary>
+    Public Const OpenFlag_NoUI As Int32 = 1
+
+    Private Shared ReadOnly ErrorTexts As New Dictionary(Of Int32, String) From {
+        {E_FILENOTFOUND, "The file was not found."},
+        {E_INVALIDARG, "Invalid argument."},
+        {E_NOTPDF, "The file is not a PDF document or is damaged."},
+        {E_PASSWORD, "The password is not correct."},
+        {E_NODOCUMENT, "There is no such document."}}
+
+    Public Event OnPropertyChanged As EventHandler(Of PropertyChangeEventArgs)
+
+    Private Class Document
+        Public ID As Int32
+        Public Props As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+    End Class
+
+    Private ReadOnly m_Docs As New List(Of Document)
+    Private m_NextID As Int32 = 1
+    Private m_ActiveID As Int32 = 0
+    Private m_LastError As String = ""
+    ''' <summary>The viewer's settings: application title, bars' and panes' visibility, options.</summary>
+    Private m_Props As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase) From {
+        {"AppTitle", "PDF Viewer"}}
+
+    Public Property OcxState As AxHost.State
+
+    Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+    End Sub
+
+    Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+    End Sub
+
+    Private Sub Fail(ByVal hr As Int32, Optional ByVal detail As String = "")
+        m_LastError = detail
+        Throw New COMException(ErrorTexts(hr) & If(detail = "", "", " " & detail), hr)
+    End Sub
+
+    Private Sub Changed(ByVal name As String, Optional ByVal docPropName As String = "")
+        RaiseEvent OnPropertyChanged(Me, New PropertyChangeEventArgs(name, docPropName))
+        Invalidate()
+    End Sub
+
+    ''' <summary>Lists the open documents, the active one marked, in place of their pages.</summary>
+    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        Dim lines = m_Docs.Select(Function(d) If(d.ID = m_ActiveID, "> ", "   ") & d.Props("Title") & "  (" & d.Props("FileName") & ")")
+        e.Graphics.DrawString(m_Props("AppTitle") & vbCrLf & vbCrLf & String.Join(vbCrLf, lines), Font, System.Drawing.Brushes.Black, 8, 8)
+    End Sub
+
+    Public Sub GetTextFromResult(ByVal hr As Int32, ByRef text As String)
+        If Not ErrorTexts.TryGetValue(hr, text) Then Fail(E_INVALIDARG, "Unknown result code " & Hex(hr) & ".")
+        If m_LastError <> "" Then text &= " " & m_LastError
+    End Sub
+
+    Private Function FindDoc(ByVal docID As Int32) As Document
+        Dim d As Document = m_Docs.Find(Function(x) x.ID = docID)
+        If d Is Nothing Then Fail(E_NODOCUMENT, "(ID " & docID & ")")
+        Return d
+    End Function
+
+    Public Sub GetDocumentsCount(ByRef count As Int32)
+        count = m_Docs.Count
+    End Sub
+
+    Public Sub GetDocumentIndex(ByVal docID As Int32, ByRef index As Int32)
+        index = m_Docs.IndexOf(FindDoc(docID))
+    End Sub
+
+    Public Sub GetDocumentID(ByVal index As Int32, ByRef docID As Int32)
+        If index < 0 Or index >= m_Docs.Count Then Fail(E_NODOCUMENT, "(index " & index & ")")
+        docID = m_Docs(index).ID
+    End Sub
+
+    Public Sub GetDocumentProperty(ByVal docID As Int32, ByVal name As String, ByRef value As Object, ByVal flags As Int32)
+        If Not FindDoc(docID).Props.TryGetValue(name, value) Then Fail(E_INVALIDARG, name)
+    End Sub
+
+    ''' <summary>Reads a PDF's information, version, pages and layout with PdfPig.</summary>
+    Private Function ReadDocument(ByVal fileName As String, ByVal password As String) As Document
+        If Not File.Exists(fileName) Then Fail(E_FILENOTFOUND, fileName)
+        Dim d As New Document
+        Try
+            Using pdf = UglyToad.PdfPig.PdfDocument.Open(fileName, New UglyToad.PdfPig.ParsingOptions With {.Password = password})
+                Dim info = pdf.Information
+                d.Props("FileName") = Path.GetFullPath(fileName)
+                d.Props("Modified") = 0
+                d.Props("Title") = If(info.Title, "")
+                d.Props("Author") = If(info.Author, "")
+                d.Props("Subject") = If(info.Subject, "")
+                d.Props("Keywords") = If(info.Keywords, "")
+                d.Props("Producer") = If(info.Producer, "")
+                d.Props("Creator") = If(info.Creator, "")
+                ' One byte: the major number in the high nibble, the minor in the low one (1.7 is &H17).
+                Dim major As Int32 = Int(pdf.Version)
+                d.Props("Version") = (major << 4) Or CInt(Math.Round((pdf.Version - major) * 10))
+                d.Props("Pages.Count") = pdf.NumberOfPages
+                d.Props("Pages.Current") = 0
+                Dim layout As UglyToad.PdfPig.Tokens.NameToken = Nothing
+                pdf.Structure.Catalog.CatalogDictionary.TryGet(UglyToad.PdfPig.Tokens.NameToken.PageLayout, layout)
+                d.Props("Pages.Layout") = If(layout Is Nothing, "SinglePage", layout.Data)
+                d.Props("Pages.Zoom") = 100
+            End Using
+        Catch ex As UglyToad.PdfPig.Exceptions.PdfDocumentEncryptedException
+            Fail(E_PASSWORD, Path.GetFileName(fileName))
+        Catch ex As Exception
+            Fail(E_NOTPDF, Path.GetFileName(fileName))
+        End Try
+        Return d
+    End Function
+
+    ''' <summary>Opens a PDF file and makes it the active document. Unless flags hold OpenFlag_NoUI,
+    ''' a wrong password is asked for again once.</summary>
+    Public Sub OpenDocument(ByVal fileName As String, ByVal password As String, ByRef docID As Int32, ByVal flags As Int32)
+        Dim d As Document
+        Try
+            d = ReadDocument(fileName, password)
+        Catch ex As COMException When ex.ErrorCode = E_PASSWORD And (flags And OpenFlag_NoUI) = 0
+            d = ReadDocument(fileName, InputBox("Password for " & Path.GetFileName(fileName) & ":", m_Props("AppTitle")))
+        End Try
+        d.ID = m_NextID
+        m_NextID += 1
+        m_Docs.Add(d)
+        docID = d.ID
+        Activate(d.ID)
+        Changed("Documents.Count")
+    End Sub
+
+    ''' <summary>The viewer's own Open dialog; a failure shows the viewer's own error box.</summary>
+    Public Sub ShowOpenDialog()
+        Using dlg As New OpenFileDialog With {.Title = m_Props("AppTitle"), .Filter = "PDF files (*.pdf)|*.pdf"}
+            If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Try
+                OpenDocument(dlg.FileName, "", 0, 0)
+            Catch ex As COMException
+                MessageBox.Show(Me, ex.Message, m_Props("AppTitle"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        End Using
+    End Sub
+
+    Private Sub Activate(ByVal docID As Int32)
+        If docID = m_ActiveID Then Exit Sub
+        m_ActiveID = docID
+        Changed("Documents.Active")
+    End Sub
+
+    Public Sub CloseDocument(ByVal docID As Int32)
+        m_Docs.Remove(FindDoc(docID))
+        If docID = m_ActiveID Then Activate(If(m_Docs.Count = 0, 0, m_Docs(m_Docs.Count - 1).ID))
+        Changed("Documents.Count")
+    End Sub
+
+    Public Sub CloseAllDocuments()
+        m_Docs.Clear()
+        Activate(0)
+        Changed("Documents.Count")
+    End Sub
+
+    ''' <summary>Parses a view object's name, e.g. View.Bars["Menu"].Visible or
+    ''' Documents[#3].View.Panes["Bookmarks"].Visible; objType holds 1 for the main view, 2 for a pane.</summary>
+    Public Sub GetViewObjectFromName(ByVal name As String, ByRef objType As Int32, ByRef objIndex As Int32, ByRef objName As String)
+        Dim m = System.Text.RegularExpressions.Regex.Match(name, "^(Documents\[#(\d+)\]\.)?View\.(Bars|Panes)\[""(\w+)""\]\.Visible$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        If Not m.Success Then Fail(E_INVALIDARG, name)
+        If m.Groups(1).Success Then FindDoc(CInt(m.Groups(2).Value))
+        objType = If(m.Groups(1).Success, 0, 1) Or If(StrComp(m.Groups(3).Value, "Panes", CompareMethod.Text) = 0, 2, 0)
+        objIndex = 0
+        objName = m.Groups(4).Value
+    End Sub
+
+    ''' <summary>A view object's key in the settings: documents share their bars' and panes' visibility.</summary>
+    Private Function ViewKey(ByVal name As String) As String
+        Dim objType As Int32, objName As String = ""
+        GetViewObjectFromName(name, objType, 0, objName)
+        Return If((objType And 2) <> 0, "View.Panes[""", "View.Bars[""") & objName & """].Visible"
+    End Function
+
+    Public Sub GetProperty(ByVal name As String, ByRef value As Object, ByVal flags As Int32)
+        Dim m = System.Text.RegularExpressions.Regex.Match(name, "^Documents\[#(\d+)\]\.(.+)$")
+        If StrComp(name, "Documents.Count", CompareMethod.Text) = 0 Then
+            value = m_Docs.Count
+        ElseIf StrComp(name, "Documents.Active", CompareMethod.Text) = 0 Then
+            value = m_ActiveID
+        ElseIf name.Contains("View.") Then
+            If Not m_Props.TryGetValue(ViewKey(name), value) Then value = 1
+        ElseIf m.Success Then
+            GetDocumentProperty(CInt(m.Groups(1).Value), m.Groups(2).Value, value, flags)
+        ElseIf Not m_Props.TryGetValue(name, value) Then
+            Fail(E_INVALIDARG, name)
+        End If
+    End Sub
+
+    Public Sub SetProperty(ByVal name As String, ByVal value As Object, ByVal flags As Int32)
+        If StrComp(name, "Documents.Active", CompareMethod.Text) = 0 Then
+            Activate(FindDoc(CInt(value)).ID)
+            Exit Sub
+        ElseIf name.Contains("View.") Then
+            m_Props(ViewKey(name)) = If(CInt(value) <> 0, 1, 0)
+        Else
+            m_Props(name) = value
+        End If
+        Changed(name)
+    End Sub
+End Class
