@@ -508,4 +508,18 @@ Partial Public Class Form1
                    End Sub)
     End Sub
 
+    Private Sub button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
+        ViewerCall(Sub() AxCoPDFXCview1.SetProperty("AppTitle", t_AppTitle.Text, 0))
+    End Sub
+
+    Private Sub b_JRun_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_JRun.Click
+        Dim pResult As String = ""
+        Try
+            AxCoPDFXCview1.RunJavaScript(t_Jscript.Text, pResult)
+        Catch ex As COMException
+            AxCoPDFXCview1.GetTextFromResult(ex.ErrorCode, pResult)
+        End Try
+        t_Jresult.Text = pResult
+    End Sub
+
 End Class

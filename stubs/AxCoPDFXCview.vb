@@ -1,7 +1,8 @@
 ' STAND-IN, not the real viewer. The PDF viewer ActiveX control that Form1 hosts can't be had here
 ' (no COM, no Windows), so this plain WinForms Control stands in for it, with the members that Form1
 ' calls, in the shapes it calls them: results come back through ByRef arguments, and a failure throws
-' a COMException whose HRESULT GetTextFromResult turns into text. Documents are read with PdfPig.
+' a COMException whose HRESULT GetTextFromResult turns into text. Documents are read with PdfPig,
+' scripts run with Jint.
 ' Pages are not rendered: the control only lists the open documents.
 
 ''' <summary>Raised for every change of a viewer property, e.g. "Documents.Active" or
@@ -26,6 +27,7 @@ Public Class AxCoPDFXCview
     Public Const E_NOTPDF As Int32 = &H82000001
     Public Const E_PASSWORD As Int32 = &H82000002
     Public Const E_NODOCUMENT As Int32 = &H82000003
+    Public Const E_JSERROR As Int32 = &H82000004
     ''' <summary>OpenDocument flag: show no dialog of the viewer's own (no password prompt).</summary>
     Public Const OpenFlag_NoUI As Int32 = 1
 
@@ -34,7 +36,8 @@ Public Class AxCoPDFXCview
         {E_INVALIDARG, "Invalid argument."},
         {E_NOTPDF, "The file is not a PDF document or is damaged."},
         {E_PASSWORD, "The password is not correct."},
-        {E_NODOCUMENT, "There is no such document."}}
+        {E_NODOCUMENT, "There is no such document."},
+        {E_JSERROR, "JavaScript error:"}}
 
     Public Event OnPropertyChanged As EventHandler(Of PropertyChangeEventArgs)
 
@@ -226,5 +229,14 @@ Public Class AxCoPDFXCview
             m_Props(name) = value
         End If
         Changed(name)
+    End Sub
+
+    ''' <summary>Runs a script with Jint; result is the value of its last statement.</summary>
+    Public Sub RunJavaScript(ByVal script As String, ByRef result As String)
+        Try
+            result = New Jint.Engine().Evaluate(script).ToString()
+        Catch ex As Exception
+            Fail(E_JSERROR, ex.Message)
+        End Try
     End Sub
 End Class

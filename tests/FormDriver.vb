@@ -26,17 +26,19 @@ Public Class FormDriver
         c.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Clicks a control that opens a modal window; hands that window to answer (or closes it),
-    ''' and returns its caption and message, or Nothing when no window opened.</summary>
+    ''' <summary>Clicks a control that opens a modal window; hands the first such window to answer (or
+    ''' closes it) and closes any later one; returns the first one's caption and message, or Nothing.</summary>
     Public Function ClickForWindow(ByVal name As String, Optional ByVal answer As Action(Of Form) = Nothing) As String
         Dim seen As String = Nothing
         Using t As New Timer With {.Interval = 50}
             AddHandler t.Tick, Sub()
                                    Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x IsNot Form And x.Visible)
-                                   If f Is Nothing Or seen IsNot Nothing Then Exit Sub
+                                   If f Is Nothing Then Exit Sub
+                                   If seen IsNot Nothing Or answer Is Nothing Then f.Close()
+                                   If seen IsNot Nothing Then Exit Sub
                                    Dim message = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                    seen = f.Text & "|" & If(message Is Nothing, "", message.GetValue(f))
-                                   If answer Is Nothing Then f.Close() Else answer(f)
+                                   If answer IsNot Nothing Then answer(f)
                                End Sub
             t.Start()
             Raise(name)
