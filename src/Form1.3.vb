@@ -474,6 +474,7 @@ Partial Public Class Form1
         Try
             OnPropertyChangedDocument(e.Name, e.DocPropName, False)
             OnProperyChangedView(e.Name)
+            If g_bActiveDocChanged Then ShowActiveDocument()
         Finally
             g_bActiveDocChanged = False
         End Try
@@ -520,6 +521,32 @@ Partial Public Class Form1
             AxCoPDFXCview1.GetTextFromResult(ex.ErrorCode, pResult)
         End Try
         t_Jresult.Text = pResult
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ShowActiveDocument()
+    End Sub
+
+    ''' <summary>Shows the active document's file name and the current printer on the Print tab.</summary>
+    Sub ShowActiveDocument()
+        Dim pFileName = "<None>", pPrinter = ""
+        If g_nActiveDocID > 0 Then AxCoPDFXCview1.GetDocumentProperty(g_nActiveDocID, "FileName", pFileName, 0)
+        AxCoPDFXCview1.GetProperty("Print.Printer", pPrinter, 0)
+        l_pFileName.Text = pFileName
+        l_PrinterName.Text = pPrinter
+    End Sub
+
+    Private Sub b_Print_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_Print.Click
+        ViewerCall(Sub()
+                       AxCoPDFXCview1.SetProperty("Print.Grayscale", cb_printGrayscale.Checked, 0)
+                       AxCoPDFXCview1.SetProperty("Print.Reverse", cb_printReverse.Checked, 0)
+                       AxCoPDFXCview1.SetProperty("Print.Range", If(cb_printExactly.Checked, t_printExactly.Text, If(cb_printCurr.Checked, "Current", "All")), 0)
+                       AxCoPDFXCview1.PrintDocument(g_nActiveDocID, False)
+                   End Sub)
+    End Sub
+
+    Private Sub b_PrintDlg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_PrintDlg.Click
+        ViewerCall(Sub() AxCoPDFXCview1.PrintDocument(g_nActiveDocID, True))
     End Sub
 
 End Class

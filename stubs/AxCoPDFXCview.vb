@@ -2,8 +2,8 @@
 ' (no COM, no Windows), so this plain WinForms Control stands in for it, with the members that Form1
 ' calls, in the shapes it calls them: results come back through ByRef arguments, and a failure throws
 ' a COMException whose HRESULT GetTextFromResult turns into text. Documents are read with PdfPig,
-' scripts run with Jint.
-' Pages are not rendered: the control only lists the open documents.
+' scripts run with Jint. Pages are not rendered: the control only lists the open documents, and print
+' jobs go to the printer stand-in (StandInPrinter.vb).
 
 ''' <summary>Raised for every change of a viewer property, e.g. "Documents.Active" or
 ''' "Documents[#3].Title" (DocPropName "Title").</summary>
@@ -18,7 +18,7 @@ Public Class PropertyChangeEventArgs
     End Sub
 End Class
 
-Public Class AxCoPDFXCview
+Partial Public Class AxCoPDFXCview
     Inherits Control
     Implements System.ComponentModel.ISupportInitialize
 
@@ -52,7 +52,8 @@ Public Class AxCoPDFXCview
     Private m_LastError As String = ""
     ''' <summary>The viewer's settings: application title, bars' and panes' visibility, options.</summary>
     Private m_Props As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase) From {
-        {"AppTitle", "PDF Viewer"}}
+        {"AppTitle", "PDF Viewer"},
+        {"Print.Printer", StandInPrinter.PrinterName}, {"Print.Grayscale", False}, {"Print.Reverse", False}, {"Print.Range", "All"}}
 
     Public Property OcxState As AxHost.State
 

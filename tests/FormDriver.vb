@@ -72,3 +72,23 @@ Public Class FormDriver
         Form.Dispose()
     End Sub
 End Class
+
+''' <summary>Collects what is written on standard output, where the printer stand-in writes its jobs.</summary>
+Public Class PrinterOutput
+    Implements IDisposable
+
+    Private ReadOnly m_Old As TextWriter = Console.Out
+    Private ReadOnly m_Out As New StringWriter
+
+    Public Sub New()
+        Console.SetOut(m_Out)
+    End Sub
+
+    Public Function Jobs() As String
+        Return m_Out.ToString()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Console.SetOut(m_Old)
+    End Sub
+End Class
