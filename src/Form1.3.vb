@@ -527,12 +527,13 @@ Partial Public Class Form1
         ShowActiveDocument()
     End Sub
 
-    ''' <summary>Shows the active document's file name and the current printer on the Print tab.</summary>
+    ''' <summary>Shows the active document's file name and the current printer on the Print and Export tabs.</summary>
     Sub ShowActiveDocument()
         Dim pFileName = "<None>", pPrinter = ""
         If g_nActiveDocID > 0 Then AxCoPDFXCview1.GetDocumentProperty(g_nActiveDocID, "FileName", pFileName, 0)
         AxCoPDFXCview1.GetProperty("Print.Printer", pPrinter, 0)
         l_pFileName.Text = pFileName
+        l_pFileNameExp.Text = pFileName
         l_PrinterName.Text = pPrinter
     End Sub
 
@@ -547,6 +548,28 @@ Partial Public Class Form1
 
     Private Sub b_PrintDlg_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_PrintDlg.Click
         ViewerCall(Sub() AxCoPDFXCview1.PrintDocument(g_nActiveDocID, True))
+    End Sub
+
+    Private Sub b_exportBrowse_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_exportBrowse.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then t_exportDestination.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    Private Sub b_ApplyAndExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_ApplyAndExport.Click
+        ViewerCall(Sub()
+                       AxCoPDFXCview1.SetProperty("Export.ImageType", cob_ImageType.Text, 0)
+                       AxCoPDFXCview1.SetProperty("Export.Mode", cob_ExportMode.SelectedIndex, 0)
+                       AxCoPDFXCview1.SetProperty("Export.Resolution", cob_Resolution.Text, 0)
+                       AxCoPDFXCview1.SetProperty("Export.Transparent", cb_Transparent.Checked, 0)
+                       AxCoPDFXCview1.SetProperty("Export.Range", If(rb_exportExactly.Checked, t_exportExactly.Text, If(rb_exportCurr.Checked, "Current", "All")), 0)
+                       AxCoPDFXCview1.SetProperty("Export.Reverse", cb_exportReverse.Checked, 0)
+                       AxCoPDFXCview1.SetProperty("Export.Folder", t_exportDestination.Text, 0)
+                       AxCoPDFXCview1.SetProperty("Export.FileName", t_exportFileName.Text, 0)
+                       AxCoPDFXCview1.ExportDocument(g_nActiveDocID, False)
+                   End Sub)
+    End Sub
+
+    Private Sub btn_ShowExportDialog_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_ShowExportDialog.Click
+        ViewerCall(Sub() AxCoPDFXCview1.ExportDocument(g_nActiveDocID, True))
     End Sub
 
 End Class

@@ -1,5 +1,6 @@
 ' Part of the viewer STAND-IN (see AxCoPDFXCview.vb): the page ranges that print and export work on,
-' printing through the printer stand-in (StandInPrinter.vb), and the viewer's options dialogs.
+' printing through the printer stand-in (StandInPrinter.vb), export to image files of blank pages (no
+' page is rendered), and the viewer's options dialogs.
 Partial Public Class AxCoPDFXCview
 
     ''' <summary>The pages that a range names, as lists of 0-based page indexes, one list a range:
@@ -37,6 +38,69 @@ Partial Public Class AxCoPDFXCview
         If bShowDialog AndAlso Not ShowOptionsDialog("Print", "Print.Grayscale", "Print.Reverse", "Print.Range") Then Exit Sub
         Dim pages = GetPageRanges(d, m_Props("Print.Range"), m_Props("Print.Reverse")).SelectMany(Function(r) r)
         StandInPrinter.Print(d.Props("FileName"), pages.Select(Function(p) p + 1), m_Props("Print.Grayscale"))
+    End Sub
+
+    Private Shared ReadOnly ImageFormats As New Dictionary(Of String, System.Drawing.Imaging.ImageFormat)(StringComparer.OrdinalIgnoreCase) From {
+        {"BMP", System.Drawing.Imaging.ImageFormat.Bmp}, {"PNG", System.Drawing.Imaging.ImageFormat.Png}, {"GIF", System.Drawing.Imaging.ImageFormat.Gif},
+        {"JPEG", System.Drawing.Imaging.ImageFormat.Jpeg}, {"TIFF", System.Drawing.Imaging.ImageFormat.Tiff}}
+
+    ''' <summary>Exports a document's pages as images with the Export.* options: ImageType (its first
+    ''' word, such as "PNG"), Mode (0: all pages to one file, 1: a file a range, 2: a file a page),
+    ''' Resolution (dpi), Transparent, Range, Reverse, Folder and FileName, whose macros &lt;File Name&gt;
+    ''' and &lt;Page Number&gt; (a file's first page) are filled in. With bShowDialog the viewer's export
+    ''' dialog lets the options be changed first.</summary>
+    Public Sub ExportDocument(ByVal docID As Int32, ByVal bShowDialog As Boolean)
+        Dim d = FindDoc(docID)
+        If bShowDialog AndAlso Not ShowOptionsDialog("Export", "Export.ImageType", "Export.Mode", "Export.Resolution", "Export.Transparent",
+                                                     "Export.Range", "Export.Reverse", "Export.Folder", "Export.FileName") Then Exit Sub
+        Dim imageType As String = CStr(m_Props("Export.ImageType")).Split(" "c)(0)
+        Dim format As System.Drawing.Imaging.ImageFormat = Nothing
+        Dim nMode As Int32 = -1, nDpi As Int32
+        If Not ImageFormats.TryGetValue(imageType, format) Then Fail(E_NOTIMPL, "image type """ & m_Props("Export.ImageType") & """.")
+        If Not Int32.TryParse(CStr(m_Props("Export.Mode")), nMode) OrElse nMode < 0 OrElse nMode > 2 Then Fail(E_INVALIDARG, "Export mode: """ & m_Props("Export.Mode") & """.")
+        If Not Int32.TryParse(CStr(m_Props("Export.Resolution")), nDpi) OrElse nDpi <= 0 Then Fail(E_INVALIDARG, "Resolution: """ & m_Props("Export.Resolution") & """.")
+        If Not Directory.Exists(m_Props("Export.Folder")) Then Fail(E_INVALIDARG, "Destination folder: """ & m_Props("Export.Folder") & """.")
+        If m_Props("Export.FileName") = "" Then Fail(E_INVALIDARG, "The destination file name is empty.")
+        Dim ranges = GetPageRanges(d, m_Props("Export.Range"), m_Props("Export.Reverse"))
+        Dim allPages = ranges.SelectMany(Function(r) r).ToList()
+        Dim files = If(nMode = 0, New List(Of List(Of Int32)) From {allPages}, If(nMode = 1, ranges, allPages.Select(Function(p) New List(Of Int32) From {p}).ToList()))
+        For Each pages In files
+            Dim name = CStr(m_Props("Export.FileName")).Replace("<File Name>", Path.GetFileNameWithoutExtension(d.Props("FileName"))).Replace("<Page Number>", (pages(0) + 1).ToString())
+            If pages.Count > 1 AndAlso Not format.Equals(System.Drawing.Imaging.ImageFormat.Tiff) Then Fail(E_NOTIMPL, imageType & " holds one page a file.")
+            SaveImages(d, pages, nDpi, m_Props("Export.Transparent"), Path.Combine(m_Props("Export.Folder"), name & "." & imageType.ToLower()), format)
+        Next
+    End Sub
+
+    ''' <summary>Writes blank pages of each page's size at the resolution into one file, several pages
+    ''' as the frames of a multi-page image.</summary>
+    Private Sub SaveImages(ByVal d As Document, ByVal pages As List(Of Int32), ByVal nDpi As Int32, ByVal bTransparent As Boolean, ByVal fileName As String, ByVal format As System.Drawing.Imaging.ImageFormat)
+        Dim images As New List(Of System.Drawing.Bitmap)
+        Try
+            For Each p In pages
+                Dim img As New System.Drawing.Bitmap(CInt(d.PageSizes(p).Width * nDpi / 72), CInt(d.PageSizes(p).Height * nDpi / 72))
+                images.Add(img)
+                img.SetResolution(nDpi, nDpi)
+                Using g = System.Drawing.Graphics.FromImage(img)
+                    g.Clear(If(bTransparent, System.Drawing.Color.Transparent, System.Drawing.Color.White))
+                End Using
+            Next
+            If images.Count = 1 Then
+                images(0).Save(fileName, format)
+            Else
+                Dim params As New System.Drawing.Imaging.EncoderParameters(1)
+                Dim frame = Sub(v As System.Drawing.Imaging.EncoderValue) params.Param(0) = New System.Drawing.Imaging.EncoderParameter(System.Drawing.Imaging.Encoder.SaveFlag, CLng(v))
+                frame(System.Drawing.Imaging.EncoderValue.MultiFrame)
+                images(0).Save(fileName, System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders().First(Function(c) c.FormatID = format.Guid), params)
+                frame(System.Drawing.Imaging.EncoderValue.FrameDimensionPage)
+                images.Skip(1).ToList().ForEach(Sub(img) images(0).SaveAdd(img, params))
+                frame(System.Drawing.Imaging.EncoderValue.Flush)
+                images(0).SaveAdd(params)
+            End If
+        Catch ex As Exception
+            Fail(E_NOTIMPL, Path.GetFileName(fileName) & ": " & ex.Message)
+        Finally
+            images.ForEach(Sub(img) img.Dispose())
+        End Try
     End Sub
 
     ''' <summary>The viewer's options dialog: a check box for each Boolean option, a text box for the

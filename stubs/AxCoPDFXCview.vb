@@ -2,8 +2,9 @@
 ' (no COM, no Windows), so this plain WinForms Control stands in for it, with the members that Form1
 ' calls, in the shapes it calls them: results come back through ByRef arguments, and a failure throws
 ' a COMException whose HRESULT GetTextFromResult turns into text. Documents are read with PdfPig,
-' scripts run with Jint. Pages are not rendered: the control only lists the open documents, and print
-' jobs go to the printer stand-in (StandInPrinter.vb).
+' scripts run with Jint. Pages are not rendered: the control only lists the open documents, print
+' jobs go to the printer stand-in (StandInPrinter.vb), and export writes blank pages of each page's
+' size at the chosen resolution, in the formats that System.Drawing writes.
 
 ''' <summary>Raised for every change of a viewer property, e.g. "Documents.Active" or
 ''' "Documents[#3].Title" (DocPropName "Title").</summary>
@@ -28,6 +29,7 @@ Partial Public Class AxCoPDFXCview
     Public Const E_PASSWORD As Int32 = &H82000002
     Public Const E_NODOCUMENT As Int32 = &H82000003
     Public Const E_JSERROR As Int32 = &H82000004
+    Public Const E_NOTIMPL As Int32 = &H80004001
     ''' <summary>OpenDocument flag: show no dialog of the viewer's own (no password prompt).</summary>
     Public Const OpenFlag_NoUI As Int32 = 1
 
@@ -37,13 +39,16 @@ Partial Public Class AxCoPDFXCview
         {E_NOTPDF, "The file is not a PDF document or is damaged."},
         {E_PASSWORD, "The password is not correct."},
         {E_NODOCUMENT, "There is no such document."},
-        {E_JSERROR, "JavaScript error:"}}
+        {E_JSERROR, "JavaScript error:"},
+        {E_NOTIMPL, "The viewer can't do this:"}}
 
     Public Event OnPropertyChanged As EventHandler(Of PropertyChangeEventArgs)
 
     Private Class Document
         Public ID As Int32
         Public Props As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>Each page's width and height in points.</summary>
+        Public PageSizes As List(Of System.Drawing.SizeF)
     End Class
 
     Private ReadOnly m_Docs As New List(Of Document)
@@ -53,7 +58,9 @@ Partial Public Class AxCoPDFXCview
     ''' <summary>The viewer's settings: application title, bars' and panes' visibility, options.</summary>
     Private m_Props As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase) From {
         {"AppTitle", "PDF Viewer"},
-        {"Print.Printer", StandInPrinter.PrinterName}, {"Print.Grayscale", False}, {"Print.Reverse", False}, {"Print.Range", "All"}}
+        {"Print.Printer", StandInPrinter.PrinterName}, {"Print.Grayscale", False}, {"Print.Reverse", False}, {"Print.Range", "All"},
+        {"Export.ImageType", "PNG"}, {"Export.Mode", 2}, {"Export.Resolution", 72}, {"Export.Transparent", False}, {"Export.Range", "All"}, {"Export.Reverse", False},
+        {"Export.Folder", Environment.GetFolderPath(Environment.SpecialFolder.Personal)}, {"Export.FileName", "<File Name>_<Page Number>"}}
 
     Public Property OcxState As AxHost.State
 
@@ -126,6 +133,7 @@ Partial Public Class AxCoPDFXCview
                 Dim major As Int32 = Int(pdf.Version)
                 d.Props("Version") = (major << 4) Or CInt(Math.Round((pdf.Version - major) * 10))
                 d.Props("Pages.Count") = pdf.NumberOfPages
+                d.PageSizes = pdf.GetPages().Select(Function(p) New System.Drawing.SizeF(p.Width, p.Height)).ToList()
                 d.Props("Pages.Current") = 0
                 Dim layout As UglyToad.PdfPig.Tokens.NameToken = Nothing
                 pdf.Structure.Catalog.CatalogDictionary.TryGet(UglyToad.PdfPig.Tokens.NameToken.PageLayout, layout)
