@@ -572,4 +572,34 @@ Partial Public Class Form1
         ViewerCall(Sub() AxCoPDFXCview1.ExportDocument(g_nActiveDocID, True))
     End Sub
 
+    ''' <summary>Lists the viewer's commands, from Refresh List or a click on the Commands tab.</summary>
+    Private Sub tabPage8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tabPage8.Click, b_CommandsRefresh.Click
+        Dim nCount As Int32, nID As Int32, nState As Int32, pName As String = "", pAdobeName As String = ""
+        listView1.Items.Clear()
+        AxCoPDFXCview1.GetCommandsCount(nCount)
+        For i = 0 To nCount - 1
+            AxCoPDFXCview1.GetCommandInfo(i, nID, nState, pName, pAdobeName)
+            listView1.Items.Add(New ListViewItem({nID.ToString(), If(nState <> 0, "On", "Off"), pName, pAdobeName}))
+        Next
+        l_CommandsListC.Text = "Commands: " & nCount
+    End Sub
+
+    Private Sub listView1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles listView1.SelectedIndexChanged
+        b_CommandExecute.Enabled = (listView1.SelectedItems.Count > 0)
+        b_CommandTurnOnOff.Enabled = (listView1.SelectedItems.Count > 0)
+    End Sub
+
+    Private Sub b_CommandExecute_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_CommandExecute.Click
+        ViewerCall(Sub() AxCoPDFXCview1.ExecuteCommand(CInt(listView1.SelectedItems(0).Text)))
+    End Sub
+
+    Private Sub b_CommandTurnOnOff_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_CommandTurnOnOff.Click
+        Dim item As ListViewItem = listView1.SelectedItems(0)
+        Dim nState As Int32 = If(item.SubItems(1).Text = "On", 0, 1)
+        ViewerCall(Sub()
+                       AxCoPDFXCview1.SetCommandState(CInt(item.Text), nState)
+                       item.SubItems(1).Text = If(nState <> 0, "On", "Off")
+                   End Sub)
+    End Sub
+
 End Class

@@ -30,6 +30,7 @@ Partial Public Class AxCoPDFXCview
     Public Const E_NODOCUMENT As Int32 = &H82000003
     Public Const E_JSERROR As Int32 = &H82000004
     Public Const E_NOTIMPL As Int32 = &H80004001
+    Public Const E_CMDDISABLED As Int32 = &H82000005
     ''' <summary>OpenDocument flag: show no dialog of the viewer's own (no password prompt).</summary>
     Public Const OpenFlag_NoUI As Int32 = 1
 
@@ -40,7 +41,8 @@ Partial Public Class AxCoPDFXCview
         {E_PASSWORD, "The password is not correct."},
         {E_NODOCUMENT, "There is no such document."},
         {E_JSERROR, "JavaScript error:"},
-        {E_NOTIMPL, "The viewer can't do this:"}}
+        {E_NOTIMPL, "The viewer can't do this:"},
+        {E_CMDDISABLED, "The command is turned off:"}}
 
     Public Event OnPropertyChanged As EventHandler(Of PropertyChangeEventArgs)
 
@@ -247,5 +249,57 @@ Partial Public Class AxCoPDFXCview
         Catch ex As Exception
             Fail(E_JSERROR, ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>A command of the viewer's own, such as its menu items run; Run does its work.</summary>
+    Private Class Command
+        Public ID As Int32
+        Public Name As String
+        Public AdobeName As String
+        Public Run As Action
+    End Class
+
+    Private ReadOnly m_Commands As New List(Of Command) From {
+        New Command With {.ID = 1, .Name = "OpenDialog", .AdobeName = "Open", .Run = AddressOf ShowOpenDialog},
+        New Command With {.ID = 2, .Name = "Close", .AdobeName = "Close", .Run = Sub() CloseDocument(m_ActiveID)},
+        New Command With {.ID = 3, .Name = "CloseAll", .AdobeName = "CloseAll", .Run = AddressOf CloseAllDocuments},
+        New Command With {.ID = 4, .Name = "PrintDialog", .AdobeName = "Print", .Run = Sub() PrintDocument(m_ActiveID, True)},
+        New Command With {.ID = 5, .Name = "ExportDialog", .AdobeName = "Export", .Run = Sub() ExportDocument(m_ActiveID, True)}}
+
+    ''' <summary>A command's state, kept with the settings: 1 on (the default), 0 off.</summary>
+    Private Function CommandStateKey(ByVal c As Command) As String
+        Return "Commands[""" & c.Name & """].State"
+    End Function
+
+    Private Function FindCommand(ByVal id As Int32) As Command
+        Dim c As Command = m_Commands.Find(Function(x) x.ID = id)
+        If c Is Nothing Then Fail(E_INVALIDARG, "Command ID " & id & ".")
+        Return c
+    End Function
+
+    Public Sub GetCommandsCount(ByRef count As Int32)
+        count = m_Commands.Count
+    End Sub
+
+    Public Sub GetCommandInfo(ByVal index As Int32, ByRef id As Int32, ByRef state As Int32, ByRef name As String, ByRef adobeName As String)
+        Dim c = m_Commands(index)
+        Dim value As Object = Nothing
+        If Not m_Props.TryGetValue(CommandStateKey(c), value) Then value = 1
+        id = c.ID
+        state = value
+        name = c.Name
+        adobeName = c.AdobeName
+    End Sub
+
+    Public Sub SetCommandState(ByVal id As Int32, ByVal state As Int32)
+        SetProperty(CommandStateKey(FindCommand(id)), If(state <> 0, 1, 0), 0)
+    End Sub
+
+    ''' <summary>Runs a command; one that is off is refused.</summary>
+    Public Sub ExecuteCommand(ByVal id As Int32)
+        Dim c = FindCommand(id)
+        Dim state As Object = Nothing
+        If m_Props.TryGetValue(CommandStateKey(c), state) AndAlso state = 0 Then Fail(E_CMDDISABLED, c.Name)
+        c.Run()
     End Sub
 End Class

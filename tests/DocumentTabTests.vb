@@ -52,7 +52,6 @@ Public Class StartTests
     <Fact>
     Sub WindowShowsTheViewerAndTheTabPanel()
         Using d As New FormDriver
-            d.Form.Show()
             Assert.Equal("PDF Form Filler", d.Form.Text)
             Assert.True(d.Viewer.Visible)
             Assert.True(d.Ctl(Of TabControl)("tabControl1").Visible)

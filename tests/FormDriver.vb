@@ -10,6 +10,10 @@ Public Class FormDriver
 
     Public ReadOnly Form As New PDFformfiller.Form1
 
+    Public Sub New()
+        Form.Show()
+    End Sub
+
     Public Function Ctl(Of T As Control)(ByVal name As String) As T
         Return CType(Form.Controls.Find(name, True).Single(), T)
     End Function
