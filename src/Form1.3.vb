@@ -602,4 +602,66 @@ Partial Public Class Form1
                    End Sub)
     End Sub
 
+    ''' <summary>"Use File" enables the file names and their Browse buttons, "Use Registry" the keys.</summary>
+    Private Sub rb_IOFile_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rb_IOFile.CheckedChanged
+        For Each c As Control In {t_ioFileSrc, t_ioFileDst, b_ioBrowse1, b_ioBrowse2}
+            c.Enabled = rb_IOFile.Checked
+        Next
+        t_ioRegSrc.Enabled = Not rb_IOFile.Checked
+        t_ioRegDst.Enabled = Not rb_IOFile.Checked
+    End Sub
+
+    Private Sub b_ioBrowse1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_ioBrowse1.Click
+        Using dlg As New OpenFileDialog
+            If dlg.ShowDialog() = DialogResult.OK Then t_ioFileSrc.Text = dlg.FileName
+        End Using
+    End Sub
+
+    Private Sub b_ioBrowse2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_ioBrowse2.Click
+        Using dlg As New SaveFileDialog
+            If dlg.ShowDialog() = DialogResult.OK Then t_ioFileDst.Text = dlg.FileName
+        End Using
+    End Sub
+
+    ''' <summary>A registry key's name with its hive written out: HKCU\Software\MyApp is
+    ''' HKEY_CURRENT_USER\Software\MyApp.</summary>
+    Function GetRegistryKeyName(ByVal keyName As String) As String
+        Dim parts() As String = keyName.Split(New Char() {"\"c}, 2)
+        If StrCompare(parts(0), "HKCU") Then parts(0) = "HKEY_CURRENT_USER"
+        If StrCompare(parts(0), "HKLM") Then parts(0) = "HKEY_LOCAL_MACHINE"
+        Return String.Join("\", parts)
+    End Function
+
+    ''' <summary>Writes the viewer's settings, serialized, to a file or to the value "Settings" of a registry key.</summary>
+    Private Sub b_IOSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_IOSave.Click
+        Dim pSettings As Object = Nothing
+        Dim stream As New MemoryStream
+        Try
+            AxCoPDFXCview1.GetSettings(pSettings)
+            Call New BinaryFormatter().Serialize(stream, pSettings)
+            If rb_IOFile.Checked Then
+                File.WriteAllBytes(t_ioFileDst.Text, stream.ToArray())
+            Else
+                Registry.SetValue(GetRegistryKeyName(t_ioRegDst.Text), "Settings", stream.ToArray(), RegistryValueKind.Binary)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub b_IOLoad_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_IOLoad.Click
+        Dim pData() As Byte
+        Try
+            If rb_IOFile.Checked Then
+                pData = File.ReadAllBytes(t_ioFileSrc.Text)
+            Else
+                pData = Registry.GetValue(GetRegistryKeyName(t_ioRegSrc.Text), "Settings", Nothing)
+                If pData Is Nothing Then Throw New IOException("There are no settings at " & t_ioRegSrc.Text & ".")
+            End If
+            AxCoPDFXCview1.SetSettings(New BinaryFormatter().Deserialize(New MemoryStream(pData)))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
 End Class

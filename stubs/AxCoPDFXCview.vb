@@ -57,12 +57,17 @@ Partial Public Class AxCoPDFXCview
     Private m_NextID As Int32 = 1
     Private m_ActiveID As Int32 = 0
     Private m_LastError As String = ""
-    ''' <summary>The viewer's settings: application title, bars' and panes' visibility, options.</summary>
-    Private m_Props As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase) From {
-        {"AppTitle", "PDF Viewer"},
-        {"Print.Printer", StandInPrinter.PrinterName}, {"Print.Grayscale", False}, {"Print.Reverse", False}, {"Print.Range", "All"},
-        {"Export.ImageType", "PNG"}, {"Export.Mode", 2}, {"Export.Resolution", 72}, {"Export.Transparent", False}, {"Export.Range", "All"}, {"Export.Reverse", False},
-        {"Export.Folder", Environment.GetFolderPath(Environment.SpecialFolder.Personal)}, {"Export.FileName", "<File Name>_<Page Number>"}}
+    ''' <summary>The viewer's settings: application title, bars' and panes' visibility, commands'
+    ''' states, options; their defaults below.</summary>
+    Private m_Props As Dictionary(Of String, Object) = DefaultSettings()
+
+    Private Shared Function DefaultSettings() As Dictionary(Of String, Object)
+        Return New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase) From {
+            {"AppTitle", "PDF Viewer"},
+            {"Print.Printer", StandInPrinter.PrinterName}, {"Print.Grayscale", False}, {"Print.Reverse", False}, {"Print.Range", "All"},
+            {"Export.ImageType", "PNG"}, {"Export.Mode", 2}, {"Export.Resolution", 72}, {"Export.Transparent", False}, {"Export.Range", "All"}, {"Export.Reverse", False},
+            {"Export.Folder", Environment.GetFolderPath(Environment.SpecialFolder.Personal)}, {"Export.FileName", "<File Name>_<Page Number>"}}
+    End Function
 
     Public Property OcxState As AxHost.State
 
@@ -301,5 +306,19 @@ Partial Public Class AxCoPDFXCview
         Dim state As Object = Nothing
         If m_Props.TryGetValue(CommandStateKey(c), state) AndAlso state = 0 Then Fail(E_CMDDISABLED, c.Name)
         c.Run()
+    End Sub
+
+    ''' <summary>The viewer's settings, to be kept: a serializable copy.</summary>
+    Public Sub GetSettings(ByRef settings As Object)
+        settings = New Dictionary(Of String, Object)(m_Props)
+    End Sub
+
+    ''' <summary>Takes settings that GetSettings gave; what they leave out goes back to its default.</summary>
+    Public Sub SetSettings(ByVal settings As Object)
+        m_Props = DefaultSettings()
+        For Each setting As KeyValuePair(Of String, Object) In settings
+            m_Props(setting.Key) = setting.Value
+        Next
+        Changed("FullUpdate")
     End Sub
 End Class
