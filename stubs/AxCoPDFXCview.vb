@@ -221,15 +221,12 @@ Partial Public Class AxCoPDFXCview
     End Function
 
     Public Sub GetProperty(ByVal name As String, ByRef value As Object, ByVal flags As Int32)
-        Dim m = System.Text.RegularExpressions.Regex.Match(name, "^Documents\[#(\d+)\]\.(.+)$")
         If StrComp(name, "Documents.Count", CompareMethod.Text) = 0 Then
             value = m_Docs.Count
         ElseIf StrComp(name, "Documents.Active", CompareMethod.Text) = 0 Then
             value = m_ActiveID
         ElseIf name.Contains("View.") Then
             If Not m_Props.TryGetValue(ViewKey(name), value) Then value = 1
-        ElseIf m.Success Then
-            GetDocumentProperty(CInt(m.Groups(1).Value), m.Groups(2).Value, value, flags)
         ElseIf Not m_Props.TryGetValue(name, value) Then
             Fail(E_INVALIDARG, name)
         End If
