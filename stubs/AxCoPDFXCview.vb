@@ -6,8 +6,8 @@
 ' jobs go to the printer stand-in (StandInPrinter.vb), and export writes blank pages of each page's
 ' size at the chosen resolution, in the formats that System.Drawing writes.
 
-''' <summary>Raised for every change of a viewer property, e.g. "Documents.Active" or
-''' "Documents[#3].Title" (DocPropName "Title").</summary>
+''' <summary>Raised for every change of a viewer property, e.g. "Documents.Active". DocPropName would
+''' name a changed document property; this stand-in's documents never change, so it is empty.</summary>
 Public Class PropertyChangeEventArgs
     Inherits EventArgs
     Public ReadOnly Name As String
@@ -82,8 +82,8 @@ Partial Public Class AxCoPDFXCview
         Throw New COMException(ErrorTexts(hr) & If(detail = "", "", " " & detail), hr)
     End Sub
 
-    Private Sub Changed(ByVal name As String, Optional ByVal docPropName As String = "")
-        RaiseEvent OnPropertyChanged(Me, New PropertyChangeEventArgs(name, docPropName))
+    Private Sub Changed(ByVal name As String)
+        RaiseEvent OnPropertyChanged(Me, New PropertyChangeEventArgs(name, ""))
         Invalidate()
     End Sub
 
@@ -268,9 +268,15 @@ Partial Public Class AxCoPDFXCview
         New Command With {.ID = 4, .Name = "PrintDialog", .AdobeName = "Print", .Run = Sub() PrintDocument(m_ActiveID, True)},
         New Command With {.ID = 5, .Name = "ExportDialog", .AdobeName = "Export", .Run = Sub() ExportDocument(m_ActiveID, True)}}
 
-    ''' <summary>A command's state, kept with the settings: 1 on (the default), 0 off.</summary>
     Private Function CommandStateKey(ByVal c As Command) As String
         Return "Commands[""" & c.Name & """].State"
+    End Function
+
+    ''' <summary>A command's state, kept with the settings: 1 on (the default), 0 off.</summary>
+    Private Function CommandState(ByVal c As Command) As Int32
+        Dim value As Object = Nothing
+        If Not m_Props.TryGetValue(CommandStateKey(c), value) Then value = 1
+        Return value
     End Function
 
     Private Function FindCommand(ByVal id As Int32) As Command
@@ -285,10 +291,8 @@ Partial Public Class AxCoPDFXCview
 
     Public Sub GetCommandInfo(ByVal index As Int32, ByRef id As Int32, ByRef state As Int32, ByRef name As String, ByRef adobeName As String)
         Dim c = m_Commands(index)
-        Dim value As Object = Nothing
-        If Not m_Props.TryGetValue(CommandStateKey(c), value) Then value = 1
         id = c.ID
-        state = value
+        state = CommandState(c)
         name = c.Name
         adobeName = c.AdobeName
     End Sub
@@ -300,8 +304,7 @@ Partial Public Class AxCoPDFXCview
     ''' <summary>Runs a command; one that is off is refused.</summary>
     Public Sub ExecuteCommand(ByVal id As Int32)
         Dim c = FindCommand(id)
-        Dim state As Object = Nothing
-        If m_Props.TryGetValue(CommandStateKey(c), state) AndAlso state = 0 Then Fail(E_CMDDISABLED, c.Name)
+        If CommandState(c) = 0 Then Fail(E_CMDDISABLED, c.Name)
         c.Run()
     End Sub
 
