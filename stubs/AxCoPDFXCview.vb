@@ -87,6 +87,12 @@ Partial Public Class AxCoPDFXCview
         Invalidate()
     End Sub
 
+    ''' <summary>Once ready, the viewer tells its host its whole state.</summary>
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+        MyBase.OnHandleCreated(e)
+        Changed("FullUpdate")
+    End Sub
+
     ''' <summary>Lists the open documents, the active one marked, in place of their pages.</summary>
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         Dim lines = m_Docs.Select(Function(d) If(d.ID = m_ActiveID, "> ", "   ") & d.Props("Title") & "  (" & d.Props("FileName") & ")")

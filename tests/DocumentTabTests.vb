@@ -57,4 +57,15 @@ Public Class StartTests
             Assert.True(d.Ctl(Of TabControl)("tabControl1").Visible)
         End Using
     End Sub
+
+    <Fact>
+    Sub NewWindowShowsTheViewersState()
+        Using d As New FormDriver
+            Assert.True(d.Ctl(Of CheckBox)("cb_Menu").Checked)
+            Assert.True(d.Ctl(Of CheckBox)("cb_Search").Checked)
+            Assert.False(d.Ctl(Of CheckBox)("cb_Bookmarks").Enabled)
+            Assert.False(d.Ctl(Of CheckBox)("cb_Options").Enabled)
+            Assert.Equal("ID: <None>", d.Text("l_ID"))
+        End Using
+    End Sub
 End Class

@@ -9,11 +9,9 @@ Public Class ViewTabTests
 
             ' Document bars and panes are read once a document is active.
             d.Viewer.SetProperty("View.Panes[""Bookmarks""].Visible", 0, 0)
-            Assert.False(d.Ctl(Of CheckBox)("cb_Search").Checked)
             d.Open(FormDriver.MakePdf("Viewed", "Cy", 1))
             Assert.False(d.Ctl(Of CheckBox)("cb_Bookmarks").Checked)
             Assert.True(d.Ctl(Of CheckBox)("cb_Options").Checked)
-            Assert.True(d.Ctl(Of CheckBox)("cb_Search").Checked)
         End Using
     End Sub
 End Class
