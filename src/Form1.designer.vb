@@ -1821,7 +1821,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        Me.AutoSize = False
         Me.ClientSize = New System.Drawing.Size(688, 653)
         Me.Controls.Add(Me.tabControl1)
         Me.Controls.Add(Me.AxCoPDFXCview1)

@@ -59,6 +59,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub TabPanelGrowsWithTheWindow()
+        Using d As New FormDriver
+            d.Form.WindowState = FormWindowState.Normal
+            Dim panel = d.Ctl(Of TabControl)("tabControl1")
+            Dim before = panel.Height
+            d.Form.Height += 300
+            Assert.Equal(before + 300, panel.Height)
+        End Using
+    End Sub
+
+    <Fact>
     Sub NewWindowShowsTheViewersState()
         Using d As New FormDriver
             Assert.True(d.Ctl(Of CheckBox)("cb_Menu").Checked)
