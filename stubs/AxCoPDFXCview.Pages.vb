@@ -71,35 +71,46 @@ Partial Public Class AxCoPDFXCview
         Next
     End Sub
 
-    ''' <summary>Writes blank pages of each page's size at the resolution into one file, several pages
-    ''' as the frames of a multi-page image.</summary>
+    ''' <summary>Writes blank pages of each page's size at the resolution into one file: one page with
+    ''' System.Drawing, several as the pages of a multi-page TIFF with LibTiff.NET.</summary>
     Private Sub SaveImages(ByVal d As Document, ByVal pages As List(Of Int32), ByVal nDpi As Int32, ByVal bTransparent As Boolean, ByVal fileName As String, ByVal format As System.Drawing.Imaging.ImageFormat)
-        Dim images As New List(Of System.Drawing.Bitmap)
+        Dim pixels = Function(p As Int32) New System.Drawing.Size(CInt(d.PageSizes(p).Width * nDpi / 72), CInt(d.PageSizes(p).Height * nDpi / 72))
         Try
-            For Each p In pages
-                Dim img As New System.Drawing.Bitmap(CInt(d.PageSizes(p).Width * nDpi / 72), CInt(d.PageSizes(p).Height * nDpi / 72))
-                images.Add(img)
-                img.SetResolution(nDpi, nDpi)
-                Using g = System.Drawing.Graphics.FromImage(img)
-                    g.Clear(If(bTransparent, System.Drawing.Color.Transparent, System.Drawing.Color.White))
+            If pages.Count = 1 Then
+                Using img As New System.Drawing.Bitmap(pixels(pages(0)).Width, pixels(pages(0)).Height)
+                    img.SetResolution(nDpi, nDpi)
+                    Using g = System.Drawing.Graphics.FromImage(img)
+                        g.Clear(If(bTransparent, System.Drawing.Color.Transparent, System.Drawing.Color.White))
+                    End Using
+                    img.Save(fileName, format)
                 End Using
-            Next
-            If images.Count = 1 Then
-                images(0).Save(fileName, format)
             Else
-                Dim params As New System.Drawing.Imaging.EncoderParameters(1)
-                Dim frame = Sub(v As System.Drawing.Imaging.EncoderValue) params.Param(0) = New System.Drawing.Imaging.EncoderParameter(System.Drawing.Imaging.Encoder.SaveFlag, CLng(v))
-                frame(System.Drawing.Imaging.EncoderValue.MultiFrame)
-                images(0).Save(fileName, System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders().First(Function(c) c.FormatID = format.Guid), params)
-                frame(System.Drawing.Imaging.EncoderValue.FrameDimensionPage)
-                images.Skip(1).ToList().ForEach(Sub(img) images(0).SaveAdd(img, params))
-                frame(System.Drawing.Imaging.EncoderValue.Flush)
-                images(0).SaveAdd(params)
+                Using tif = BitMiracle.LibTiff.Classic.Tiff.Open(fileName, "w")
+                    For i = 0 To pages.Count - 1
+                        Dim size = pixels(pages(i))
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.IMAGEWIDTH, size.Width)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.IMAGELENGTH, size.Height)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.BITSPERSAMPLE, 8)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.SAMPLESPERPIXEL, 4)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.EXTRASAMPLES, 1, {BitMiracle.LibTiff.Classic.ExtraSample.UNASSALPHA})
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.PHOTOMETRIC, BitMiracle.LibTiff.Classic.Photometric.RGB)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.PLANARCONFIG, BitMiracle.LibTiff.Classic.PlanarConfig.CONTIG)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.XRESOLUTION, nDpi)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.YRESOLUTION, nDpi)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.RESOLUTIONUNIT, BitMiracle.LibTiff.Classic.ResUnit.INCH)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.SUBFILETYPE, BitMiracle.LibTiff.Classic.FileType.PAGE)
+                        tif.SetField(BitMiracle.LibTiff.Classic.TiffTag.PAGENUMBER, i, pages.Count)
+                        ' Each pixel red, green, blue, alpha: white, opaque unless transparent.
+                        Dim row = Enumerable.Repeat(New Byte() {255, 255, 255, If(bTransparent, 0, 255)}, size.Width).SelectMany(Function(px) px).ToArray()
+                        For y = 0 To size.Height - 1
+                            tif.WriteScanline(row, y)
+                        Next
+                        tif.WriteDirectory()
+                    Next
+                End Using
             End If
         Catch ex As Exception
             Fail(E_NOTIMPL, Path.GetFileName(fileName) & ": " & ex.Message)
-        Finally
-            images.ForEach(Sub(img) img.Dispose())
         End Try
     End Sub
 

@@ -4,7 +4,8 @@
 ' a COMException whose HRESULT GetTextFromResult turns into text. Documents are read with PdfPig,
 ' scripts run with Jint. Pages are not rendered: the control only lists the open documents, print
 ' jobs go to the printer stand-in (StandInPrinter.vb), and export writes blank pages of each page's
-' size at the chosen resolution, in the formats that System.Drawing writes.
+' size at the chosen resolution, in the formats that System.Drawing writes, and TIFF files of several
+' pages with LibTiff.NET.
 
 ''' <summary>Raised for every change of a viewer property, e.g. "Documents.Active". DocPropName would
 ''' name a changed document property; this stand-in's documents never change, so it is empty.</summary>

@@ -12,10 +12,12 @@ Public Class ExportTabTests
         Return folder
     End Function
 
+    ''' <summary>Each file's name and first page's size; for a TIFF, its page count too.</summary>
     Private Shared Function Sizes(ByVal folder As String) As String()
         Return Directory.GetFiles(folder).OrderBy(Function(f) f).Select(Function(f)
                                                                             Using img = Drawing.Image.FromFile(f)
-                                                                                Return Path.GetFileName(f) & " " & img.Width & "x" & img.Height
+                                                                                Return Path.GetFileName(f) & " " & img.Width & "x" & img.Height &
+                                                                                    If(f.EndsWith(".tiff"), " " & img.GetFrameCount(Drawing.Imaging.FrameDimension.Page), "")
                                                                             End Using
                                                                         End Function).ToArray()
     End Function
@@ -45,6 +47,20 @@ Public Class ExportTabTests
             Assert.Contains("BMP holds one page a file", d.ClickForWindow("b_ApplyAndExport"))
             d.Ctl(Of ComboBox)("cob_ExportMode").SelectedIndex = 0
             Assert.Contains("BMP holds one page a file", d.ClickForWindow("b_ApplyAndExport"))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub TiffFilesHoldSeveralPages()
+        Using d As New FormDriver
+            d.Open(FormDriver.MakePdf("Export Tiff", "Jo", 3))
+            Dim folder = ExportTo(d, 14, 0, "72", "")
+            d.Ctl(Of RadioButton)("rb_exportAll").Checked = True
+            Assert.Null(d.ClickForWindow("b_ApplyAndExport"))
+            Assert.Equal({"Image_Export Tiff_1.tiff 612x792 3"}, Sizes(folder))
+            folder = ExportTo(d, 14, 1, "150", "1-2, 3")
+            Assert.Null(d.ClickForWindow("b_ApplyAndExport"))
+            Assert.Equal({"Image_Export Tiff_1.tiff 1275x1650 2", "Image_Export Tiff_3.tiff 1275x1650 1"}, Sizes(folder))
         End Using
     End Sub
 
