@@ -162,6 +162,8 @@ Partial Public Class Form1
             cb_Modified.Enabled = False
             cb_Modified.Checked = False
             nud_GoToPage.Value = 1
+            cob_PagesLayout.Text = ""
+            cb_SelectPagesZoom.Text = ""
 
             t_Title.Text = ""
             t_Author.Text = ""
@@ -557,7 +559,7 @@ Partial Public Class Form1
     Private Sub b_ApplyAndExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_ApplyAndExport.Click
         ViewerCall(Sub()
                        AxCoPDFXCview1.SetProperty("Export.ImageType", cob_ImageType.Text, 0)
-                       AxCoPDFXCview1.SetProperty("Export.Mode", cob_ExportMode.SelectedIndex, 0)
+                       AxCoPDFXCview1.SetProperty("Export.Mode", cob_ExportMode.Items.IndexOf(cob_ExportMode.Text), 0)
                        AxCoPDFXCview1.SetProperty("Export.Resolution", cob_Resolution.Text, 0)
                        AxCoPDFXCview1.SetProperty("Export.Transparent", cb_Transparent.Checked, 0)
                        AxCoPDFXCview1.SetProperty("Export.Range", If(rb_exportExactly.Checked, t_exportExactly.Text, If(rb_exportCurr.Checked, "Current", "All")), 0)

@@ -64,15 +64,18 @@ Partial Public Class AxCoPDFXCview
         Dim ranges = GetPageRanges(d, m_Props("Export.Range"), m_Props("Export.Reverse"))
         Dim allPages = ranges.SelectMany(Function(r) r).ToList()
         Dim files = If(nMode = 0, New List(Of List(Of Int32)) From {allPages}, If(nMode = 1, ranges, allPages.Select(Function(p) New List(Of Int32) From {p}).ToList()))
+        Dim written As New HashSet(Of String)
         For Each pages In files
             Dim name = CStr(m_Props("Export.FileName")).Replace("<File Name>", Path.GetFileNameWithoutExtension(d.Props("FileName"))).Replace("<Page Number>", (pages(0) + 1).ToString())
+            If Not written.Add(name) Then Fail(E_INVALIDARG, "The destination file name gives several files the name """ & name & """; <Page Number> tells them apart.")
             If pages.Count > 1 AndAlso Not format.Equals(System.Drawing.Imaging.ImageFormat.Tiff) Then Fail(E_NOTIMPL, imageType & " holds one page a file.")
             SaveImages(d, pages, nDpi, m_Props("Export.Transparent"), Path.Combine(m_Props("Export.Folder"), name & "." & imageType.ToLower()), format)
         Next
     End Sub
 
     ''' <summary>Writes blank pages of each page's size at the resolution into one file: one page with
-    ''' System.Drawing, several as the pages of a multi-page TIFF with LibTiff.NET.</summary>
+    ''' System.Drawing, several as the pages of a multi-page TIFF with LibTiff.NET. PNG and TIFF keep
+    ''' a transparent background; the other formats are written without one, and their pages stay white.</summary>
     Private Sub SaveImages(ByVal d As Document, ByVal pages As List(Of Int32), ByVal nDpi As Int32, ByVal bTransparent As Boolean, ByVal fileName As String, ByVal format As System.Drawing.Imaging.ImageFormat)
         Dim pixels = Function(p As Int32) New System.Drawing.Size(CInt(d.PageSizes(p).Width * nDpi / 72), CInt(d.PageSizes(p).Height * nDpi / 72))
         Try
@@ -80,7 +83,7 @@ Partial Public Class AxCoPDFXCview
                 Using img As New System.Drawing.Bitmap(pixels(pages(0)).Width, pixels(pages(0)).Height)
                     img.SetResolution(nDpi, nDpi)
                     Using g = System.Drawing.Graphics.FromImage(img)
-                        g.Clear(If(bTransparent, System.Drawing.Color.Transparent, System.Drawing.Color.White))
+                        g.Clear(If(bTransparent AndAlso (format.Equals(System.Drawing.Imaging.ImageFormat.Png) OrElse format.Equals(System.Drawing.Imaging.ImageFormat.Tiff)), System.Drawing.Color.Transparent, System.Drawing.Color.White))
                     End Using
                     img.Save(fileName, format)
                 End Using

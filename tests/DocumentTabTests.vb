@@ -26,6 +26,7 @@ Public Class DocumentTabTests
             Assert.Equal("Total Opened: 0", d.Text("l_totalOpened"))
             Assert.Equal("ID: <None>", d.Text("l_ID"))
             Assert.Equal("", d.Text("t_Title"))
+            Assert.Equal("", d.Text("cob_PagesLayout"))
         End Using
     End Sub
 

@@ -31,6 +31,9 @@ Public Class ExportTabTests
             Dim folder = ExportTo(d, 1, 2, "72", "1, 3")
             d.Raise("b_ApplyAndExport")
             Assert.Equal({"Image_Export Me_1.png 612x792", "Image_Export Me_3.png 612x792"}, Sizes(folder))
+            ' Files that would get one name are refused, not written over each other.
+            d.Ctl(Of TextBox)("t_exportFileName").Text = "Image"
+            Assert.Contains("several files the name ""Image""", d.ClickForWindow("b_ApplyAndExport"))
         End Using
     End Sub
 
@@ -41,12 +44,21 @@ Public Class ExportTabTests
             ' A file a range, in reverse order: the range 2-3 starts at page 3, and BMP holds one page a file.
             Dim folder = ExportTo(d, 0, 1, "150", "1, 3")
             d.Ctl(Of CheckBox)("cb_exportReverse").Checked = True
+            d.Ctl(Of CheckBox)("cb_Transparent").Checked = True
             d.Raise("b_ApplyAndExport")
             Assert.Equal({"Image_Export Modes_1.bmp 1275x1650", "Image_Export Modes_3.bmp 1275x1650"}, Sizes(folder))
+            ' BMP keeps no transparent background: the page stays white.
+            Using img As New Drawing.Bitmap(Path.Combine(folder, "Image_Export Modes_1.bmp"))
+                Assert.Equal(Drawing.Color.White.ToArgb(), img.GetPixel(0, 0).ToArgb())
+            End Using
             d.Ctl(Of TextBox)("t_exportExactly").Text = "2-3"
             Assert.Contains("BMP holds one page a file", d.ClickForWindow("b_ApplyAndExport"))
             d.Ctl(Of ComboBox)("cob_ExportMode").SelectedIndex = 0
             Assert.Contains("BMP holds one page a file", d.ClickForWindow("b_ApplyAndExport"))
+            ' A mode typed into the box (Mono's inner text box, as a person types) counts, though the list's selection stays on the first mode.
+            Dim modeBox = d.Ctl(Of ComboBox)("cob_ExportMode")
+            CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(modeBox), TextBox).Text = "Place each page to different image file"
+            Assert.Null(d.ClickForWindow("b_ApplyAndExport"))
         End Using
     End Sub
 
