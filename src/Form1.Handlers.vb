@@ -358,7 +358,7 @@ Partial Public Class Form1
         Return Nothing
     End Function
 
-    Private Sub OnProperyChangedView(ByVal pName As String)
+    Private Sub OnPropertyChangedView(ByVal pName As String)
         Dim bDocumentExist As Boolean = (g_nActiveDocID > 0)
         Dim cb_chkItem As CheckBox
         Dim pObjType As Int32 = -1, pObjIndex As Int32 = -1
@@ -475,7 +475,7 @@ Partial Public Class Form1
         End If
         Try
             OnPropertyChangedDocument(e.Name, e.DocPropName, False)
-            OnProperyChangedView(e.Name)
+            OnPropertyChangedView(e.Name)
             If g_bActiveDocChanged Then ShowActiveDocument()
         Finally
             g_bActiveDocChanged = False
