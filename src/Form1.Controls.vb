@@ -43,12 +43,12 @@ Partial Public Class Form1
     Private WithEvents label19 As System.Windows.Forms.Label
     Private WithEvents t_printExactly As System.Windows.Forms.TextBox
     ''' <summary>
-    ''' Despite the cb_ prefix, these three are RadioButtons. Radio buttons that share a parent
-    ''' container are mutually exclusive, so only one of them can be checked at a time.
+    ''' Radio buttons that share a parent container are mutually exclusive, so only one of them can
+    ''' be checked at a time.
     ''' </summary>
-    Private WithEvents cb_printExactly As System.Windows.Forms.RadioButton
-    Private WithEvents cb_printCurr As System.Windows.Forms.RadioButton
-    Private WithEvents cb_printAll As System.Windows.Forms.RadioButton
+    Private WithEvents rb_printExactly As System.Windows.Forms.RadioButton
+    Private WithEvents rb_printCurr As System.Windows.Forms.RadioButton
+    Private WithEvents rb_printAll As System.Windows.Forms.RadioButton
     Private WithEvents b_PrintDlg As System.Windows.Forms.Button
     Private WithEvents label17 As System.Windows.Forms.Label
     Private WithEvents cb_DenyExport As System.Windows.Forms.CheckBox
@@ -65,11 +65,7 @@ Partial Public Class Form1
     Private WithEvents b_exportBrowse As System.Windows.Forms.Button
     Private WithEvents t_exportDestination As System.Windows.Forms.TextBox
     Private WithEvents label26 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Despite its prefix, this field holds a GroupBox, not a CheckBox, so it has no Checked value
-    ''' to read.
-    ''' </summary>
-    Private WithEvents cb_exportExactly As System.Windows.Forms.GroupBox
+    Private WithEvents gb_exportRange As System.Windows.Forms.GroupBox
     Private WithEvents cb_exportReverse As System.Windows.Forms.CheckBox
     Private WithEvents label25 As System.Windows.Forms.Label
     Private WithEvents t_exportExactly As System.Windows.Forms.TextBox

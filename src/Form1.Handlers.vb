@@ -140,7 +140,7 @@ Partial Public Class Form1
 
         nud_GoToPage.Enabled = bDocumentExist
         cob_PagesLayout.Enabled = bDocumentExist
-        cb_SelectPagesZoom.Enabled = bDocumentExist
+        cob_PagesZoom.Enabled = bDocumentExist
         cb_Bookmarks.Enabled = bDocumentExist
         cb_Thumbnails.Enabled = bDocumentExist
         cb_Layers.Enabled = bDocumentExist
@@ -163,7 +163,7 @@ Partial Public Class Form1
             cb_Modified.Checked = False
             nud_GoToPage.Value = 1
             cob_PagesLayout.Text = ""
-            cb_SelectPagesZoom.Text = ""
+            cob_PagesZoom.Text = ""
 
             t_Title.Text = ""
             t_Author.Text = ""
@@ -326,11 +326,11 @@ Partial Public Class Form1
 
         pValue = ""
         If bFullUpdated Or StrCompare(pDocPropName, "Pages.Zoom") Then
-            cb_SelectPagesZoom.Text = ""
+            cob_PagesZoom.Text = ""
             Try
                 AxCoPDFXCview1.GetDocumentProperty(nDocumentID, "Pages.Zoom", pValue, 4)
             Finally
-                cb_SelectPagesZoom.Text = pValue.ToString
+                cob_PagesZoom.Text = pValue.ToString
             End Try
         End If
     End Sub
@@ -543,7 +543,7 @@ Partial Public Class Form1
         ViewerCall(Sub()
                        AxCoPDFXCview1.SetProperty("Print.Grayscale", cb_printGrayscale.Checked, 0)
                        AxCoPDFXCview1.SetProperty("Print.Reverse", cb_printReverse.Checked, 0)
-                       AxCoPDFXCview1.SetProperty("Print.Range", If(cb_printExactly.Checked, t_printExactly.Text, If(cb_printCurr.Checked, "Current", "All")), 0)
+                       AxCoPDFXCview1.SetProperty("Print.Range", If(rb_printExactly.Checked, t_printExactly.Text, If(rb_printCurr.Checked, "Current", "All")), 0)
                        AxCoPDFXCview1.PrintDocument(g_nActiveDocID, False)
                    End Sub)
     End Sub

@@ -36,7 +36,7 @@ Partial Class Form1
         Me.label8 = New System.Windows.Forms.Label
         Me.label7 = New System.Windows.Forms.Label
         Me.label6 = New System.Windows.Forms.Label
-        Me.cb_SelectPagesZoom = New System.Windows.Forms.ComboBox
+        Me.cob_PagesZoom = New System.Windows.Forms.ComboBox
         Me.cob_PagesLayout = New System.Windows.Forms.ComboBox
         Me.nud_GoToPage = New System.Windows.Forms.NumericUpDown
         Me.l_CurrentPage = New System.Windows.Forms.Label
@@ -103,9 +103,9 @@ Partial Class Form1
         Me.cb_printReverse = New System.Windows.Forms.CheckBox
         Me.label19 = New System.Windows.Forms.Label
         Me.t_printExactly = New System.Windows.Forms.TextBox
-        Me.cb_printExactly = New System.Windows.Forms.RadioButton
-        Me.cb_printCurr = New System.Windows.Forms.RadioButton
-        Me.cb_printAll = New System.Windows.Forms.RadioButton
+        Me.rb_printExactly = New System.Windows.Forms.RadioButton
+        Me.rb_printCurr = New System.Windows.Forms.RadioButton
+        Me.rb_printAll = New System.Windows.Forms.RadioButton
         Me.b_PrintDlg = New System.Windows.Forms.Button
         Me.label17 = New System.Windows.Forms.Label
         Me.tabPage6 = New System.Windows.Forms.TabPage
@@ -118,7 +118,7 @@ Partial Class Form1
         Me.b_exportBrowse = New System.Windows.Forms.Button
         Me.t_exportDestination = New System.Windows.Forms.TextBox
         Me.label26 = New System.Windows.Forms.Label
-        Me.cb_exportExactly = New System.Windows.Forms.GroupBox
+        Me.gb_exportRange = New System.Windows.Forms.GroupBox
         Me.cb_exportReverse = New System.Windows.Forms.CheckBox
         Me.label25 = New System.Windows.Forms.Label
         Me.t_exportExactly = New System.Windows.Forms.TextBox
@@ -185,7 +185,7 @@ Partial Class Form1
         Me.groupBox6.SuspendLayout()
         Me.tabPage6.SuspendLayout()
         Me.groupBox8.SuspendLayout()
-        Me.cb_exportExactly.SuspendLayout()
+        Me.gb_exportRange.SuspendLayout()
         Me.TabPage7.SuspendLayout()
         Me.tabPage8.SuspendLayout()
         Me.TabPage9.SuspendLayout()
@@ -382,7 +382,7 @@ Partial Class Form1
         Me.GroupBox7.Controls.Add(Me.label8)
         Me.GroupBox7.Controls.Add(Me.label7)
         Me.GroupBox7.Controls.Add(Me.label6)
-        Me.GroupBox7.Controls.Add(Me.cb_SelectPagesZoom)
+        Me.GroupBox7.Controls.Add(Me.cob_PagesZoom)
         Me.GroupBox7.Controls.Add(Me.cob_PagesLayout)
         Me.GroupBox7.Controls.Add(Me.nud_GoToPage)
         Me.GroupBox7.Controls.Add(Me.l_CurrentPage)
@@ -511,14 +511,14 @@ Partial Class Form1
         Me.label6.TabIndex = 23
         Me.label6.Text = "Title:"
         '
-        'cb_SelectPagesZoom
+        'cob_PagesZoom
         '
-        Me.cb_SelectPagesZoom.Enabled = False
-        Me.cb_SelectPagesZoom.FormattingEnabled = True
-        Me.cb_SelectPagesZoom.Location = New System.Drawing.Point(142, 338)
-        Me.cb_SelectPagesZoom.Name = "cb_SelectPagesZoom"
-        Me.cb_SelectPagesZoom.Size = New System.Drawing.Size(121, 21)
-        Me.cb_SelectPagesZoom.TabIndex = 22
+        Me.cob_PagesZoom.Enabled = False
+        Me.cob_PagesZoom.FormattingEnabled = True
+        Me.cob_PagesZoom.Location = New System.Drawing.Point(142, 338)
+        Me.cob_PagesZoom.Name = "cob_PagesZoom"
+        Me.cob_PagesZoom.Size = New System.Drawing.Size(121, 21)
+        Me.cob_PagesZoom.TabIndex = 22
         '
         'cob_PagesLayout
         '
@@ -1156,9 +1156,9 @@ Partial Class Form1
         Me.groupBox6.Controls.Add(Me.cb_printReverse)
         Me.groupBox6.Controls.Add(Me.label19)
         Me.groupBox6.Controls.Add(Me.t_printExactly)
-        Me.groupBox6.Controls.Add(Me.cb_printExactly)
-        Me.groupBox6.Controls.Add(Me.cb_printCurr)
-        Me.groupBox6.Controls.Add(Me.cb_printAll)
+        Me.groupBox6.Controls.Add(Me.rb_printExactly)
+        Me.groupBox6.Controls.Add(Me.rb_printCurr)
+        Me.groupBox6.Controls.Add(Me.rb_printAll)
         Me.groupBox6.Location = New System.Drawing.Point(6, 50)
         Me.groupBox6.Name = "groupBox6"
         Me.groupBox6.Size = New System.Drawing.Size(358, 155)
@@ -1193,38 +1193,38 @@ Partial Class Form1
         Me.t_printExactly.Size = New System.Drawing.Size(282, 20)
         Me.t_printExactly.TabIndex = 3
         '
-        'cb_printExactly
+        'rb_printExactly
         '
-        Me.cb_printExactly.AutoSize = True
-        Me.cb_printExactly.Location = New System.Drawing.Point(6, 65)
-        Me.cb_printExactly.Name = "cb_printExactly"
-        Me.cb_printExactly.Size = New System.Drawing.Size(58, 17)
-        Me.cb_printExactly.TabIndex = 2
-        Me.cb_printExactly.TabStop = True
-        Me.cb_printExactly.Text = "Pages:"
-        Me.cb_printExactly.UseVisualStyleBackColor = True
+        Me.rb_printExactly.AutoSize = True
+        Me.rb_printExactly.Location = New System.Drawing.Point(6, 65)
+        Me.rb_printExactly.Name = "rb_printExactly"
+        Me.rb_printExactly.Size = New System.Drawing.Size(58, 17)
+        Me.rb_printExactly.TabIndex = 2
+        Me.rb_printExactly.TabStop = True
+        Me.rb_printExactly.Text = "Pages:"
+        Me.rb_printExactly.UseVisualStyleBackColor = True
         '
-        'cb_printCurr
+        'rb_printCurr
         '
-        Me.cb_printCurr.AutoSize = True
-        Me.cb_printCurr.Location = New System.Drawing.Point(6, 42)
-        Me.cb_printCurr.Name = "cb_printCurr"
-        Me.cb_printCurr.Size = New System.Drawing.Size(87, 17)
-        Me.cb_printCurr.TabIndex = 1
-        Me.cb_printCurr.TabStop = True
-        Me.cb_printCurr.Text = "Current Page"
-        Me.cb_printCurr.UseVisualStyleBackColor = True
+        Me.rb_printCurr.AutoSize = True
+        Me.rb_printCurr.Location = New System.Drawing.Point(6, 42)
+        Me.rb_printCurr.Name = "rb_printCurr"
+        Me.rb_printCurr.Size = New System.Drawing.Size(87, 17)
+        Me.rb_printCurr.TabIndex = 1
+        Me.rb_printCurr.TabStop = True
+        Me.rb_printCurr.Text = "Current Page"
+        Me.rb_printCurr.UseVisualStyleBackColor = True
         '
-        'cb_printAll
+        'rb_printAll
         '
-        Me.cb_printAll.AutoSize = True
-        Me.cb_printAll.Location = New System.Drawing.Point(6, 19)
-        Me.cb_printAll.Name = "cb_printAll"
-        Me.cb_printAll.Size = New System.Drawing.Size(36, 17)
-        Me.cb_printAll.TabIndex = 0
-        Me.cb_printAll.TabStop = True
-        Me.cb_printAll.Text = "All"
-        Me.cb_printAll.UseVisualStyleBackColor = True
+        Me.rb_printAll.AutoSize = True
+        Me.rb_printAll.Location = New System.Drawing.Point(6, 19)
+        Me.rb_printAll.Name = "rb_printAll"
+        Me.rb_printAll.Size = New System.Drawing.Size(36, 17)
+        Me.rb_printAll.TabIndex = 0
+        Me.rb_printAll.TabStop = True
+        Me.rb_printAll.Text = "All"
+        Me.rb_printAll.UseVisualStyleBackColor = True
         '
         'b_PrintDlg
         '
@@ -1269,7 +1269,7 @@ Partial Class Form1
         Me.groupBox8.Controls.Add(Me.b_exportBrowse)
         Me.groupBox8.Controls.Add(Me.t_exportDestination)
         Me.groupBox8.Controls.Add(Me.label26)
-        Me.groupBox8.Controls.Add(Me.cb_exportExactly)
+        Me.groupBox8.Controls.Add(Me.gb_exportRange)
         Me.groupBox8.Controls.Add(Me.label24)
         Me.groupBox8.Controls.Add(Me.cob_Resolution)
         Me.groupBox8.Controls.Add(Me.cob_ExportMode)
@@ -1354,20 +1354,20 @@ Partial Class Form1
         Me.label26.TabIndex = 7
         Me.label26.Text = "Destination Folder:"
         '
-        'cb_exportExactly
+        'gb_exportRange
         '
-        Me.cb_exportExactly.Controls.Add(Me.cb_exportReverse)
-        Me.cb_exportExactly.Controls.Add(Me.label25)
-        Me.cb_exportExactly.Controls.Add(Me.t_exportExactly)
-        Me.cb_exportExactly.Controls.Add(Me.rb_exportExactly)
-        Me.cb_exportExactly.Controls.Add(Me.rb_exportCurr)
-        Me.cb_exportExactly.Controls.Add(Me.rb_exportAll)
-        Me.cb_exportExactly.Location = New System.Drawing.Point(12, 93)
-        Me.cb_exportExactly.Name = "cb_exportExactly"
-        Me.cb_exportExactly.Size = New System.Drawing.Size(358, 155)
-        Me.cb_exportExactly.TabIndex = 6
-        Me.cb_exportExactly.TabStop = False
-        Me.cb_exportExactly.Text = "Pages Range:"
+        Me.gb_exportRange.Controls.Add(Me.cb_exportReverse)
+        Me.gb_exportRange.Controls.Add(Me.label25)
+        Me.gb_exportRange.Controls.Add(Me.t_exportExactly)
+        Me.gb_exportRange.Controls.Add(Me.rb_exportExactly)
+        Me.gb_exportRange.Controls.Add(Me.rb_exportCurr)
+        Me.gb_exportRange.Controls.Add(Me.rb_exportAll)
+        Me.gb_exportRange.Location = New System.Drawing.Point(12, 93)
+        Me.gb_exportRange.Name = "gb_exportRange"
+        Me.gb_exportRange.Size = New System.Drawing.Size(358, 155)
+        Me.gb_exportRange.TabIndex = 6
+        Me.gb_exportRange.TabStop = False
+        Me.gb_exportRange.Text = "Pages Range:"
         '
         'cb_exportReverse
         '
@@ -1859,8 +1859,8 @@ Partial Class Form1
         Me.tabPage6.PerformLayout()
         Me.groupBox8.ResumeLayout(False)
         Me.groupBox8.PerformLayout()
-        Me.cb_exportExactly.ResumeLayout(False)
-        Me.cb_exportExactly.PerformLayout()
+        Me.gb_exportRange.ResumeLayout(False)
+        Me.gb_exportRange.PerformLayout()
         Me.TabPage7.ResumeLayout(False)
         Me.TabPage7.PerformLayout()
         Me.tabPage8.ResumeLayout(False)

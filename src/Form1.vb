@@ -32,7 +32,7 @@ Partial Public Class Form1
     ''' SelectedIndex on a ComboBox is -1 while no item is selected, so code that reads it must
     ''' handle that value.
     ''' </summary>
-    Private WithEvents cb_SelectPagesZoom As System.Windows.Forms.ComboBox
+    Private WithEvents cob_PagesZoom As System.Windows.Forms.ComboBox
     Private WithEvents cob_PagesLayout As System.Windows.Forms.ComboBox
     ''' <summary>
     ''' Setting Value outside the Minimum to Maximum range of a NumericUpDown throws
