@@ -69,8 +69,7 @@ Partial Public Class Form1
     ''' </summary>
     Function GetVersionStr(ByVal nVersion As Int32) As String
         If (nVersion >= &HA) And (nVersion <= &H19) Then
-            Return CStr(System.Convert.ToInt32(nVersion >> 4)) + "." + _
-                    CStr(System.Convert.ToInt32(nVersion And &HF))
+            Return CStr(nVersion >> 4) + "." + CStr(nVersion And &HF)
         End If
         Return "<Unrecognized>"
     End Function
