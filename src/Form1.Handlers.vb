@@ -1,10 +1,8 @@
 Option Explicit On
 
 Imports System.Runtime.InteropServices
-Imports System.Security.Permissions
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports Microsoft.Win32
-Imports System.Reflection
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
