@@ -79,7 +79,7 @@ Partial Public Class Form1
     Private WithEvents label23 As System.Windows.Forms.Label
     Private WithEvents label22 As System.Windows.Forms.Label
     Private WithEvents btn_ShowExportDialog As System.Windows.Forms.Button
-    Private WithEvents radioButton1 As System.Windows.Forms.RadioButton
+    Private WithEvents rb_exportImages As System.Windows.Forms.RadioButton
     Private WithEvents l_pFileNameExp As System.Windows.Forms.Label
     Private WithEvents label21 As System.Windows.Forms.Label
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog

@@ -508,7 +508,7 @@ Partial Public Class Form1
                    End Sub)
     End Sub
 
-    Private Sub button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
+    Private Sub button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles b_SetAppTitle.Click
         ViewerCall(Sub() AxCoPDFXCview1.SetProperty("AppTitle", t_AppTitle.Text, 0))
     End Sub
 

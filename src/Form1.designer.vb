@@ -14,7 +14,7 @@ Partial Class Form1
         Me.cb_DenyProgressDisplaying = New System.Windows.Forms.CheckBox
         Me.cb_DenyExport = New System.Windows.Forms.CheckBox
         Me.cb_DenyContext = New System.Windows.Forms.CheckBox
-        Me.button2 = New System.Windows.Forms.Button
+        Me.b_SetAppTitle = New System.Windows.Forms.Button
         Me.cb_EnableAllAccel = New System.Windows.Forms.CheckBox
         Me.groupBox1 = New System.Windows.Forms.GroupBox
         Me.rb_MDI = New System.Windows.Forms.RadioButton
@@ -132,7 +132,7 @@ Partial Class Form1
         Me.label23 = New System.Windows.Forms.Label
         Me.label22 = New System.Windows.Forms.Label
         Me.btn_ShowExportDialog = New System.Windows.Forms.Button
-        Me.radioButton1 = New System.Windows.Forms.RadioButton
+        Me.rb_exportImages = New System.Windows.Forms.RadioButton
         Me.l_pFileNameExp = New System.Windows.Forms.Label
         Me.label21 = New System.Windows.Forms.Label
         Me.TabPage7 = New System.Windows.Forms.TabPage
@@ -229,7 +229,7 @@ Partial Class Form1
         Me.tabPage1.Controls.Add(Me.cb_DenyProgressDisplaying)
         Me.tabPage1.Controls.Add(Me.cb_DenyExport)
         Me.tabPage1.Controls.Add(Me.cb_DenyContext)
-        Me.tabPage1.Controls.Add(Me.button2)
+        Me.tabPage1.Controls.Add(Me.b_SetAppTitle)
         Me.tabPage1.Controls.Add(Me.cb_EnableAllAccel)
         Me.tabPage1.Controls.Add(Me.groupBox1)
         Me.tabPage1.Controls.Add(Me.t_AppTitle)
@@ -272,15 +272,15 @@ Partial Class Form1
         Me.cb_DenyContext.Text = "Deny All Context Menus"
         Me.cb_DenyContext.UseVisualStyleBackColor = True
         '
-        'button2
+        'b_SetAppTitle
         '
-        Me.button2.Location = New System.Drawing.Point(317, 30)
-        Me.button2.Name = "button2"
-        Me.button2.Size = New System.Drawing.Size(46, 22)
-        Me.button2.TabIndex = 5
-        Me.button2.Text = "Set"
-        Me.button2.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.button2.UseVisualStyleBackColor = True
+        Me.b_SetAppTitle.Location = New System.Drawing.Point(317, 30)
+        Me.b_SetAppTitle.Name = "b_SetAppTitle"
+        Me.b_SetAppTitle.Size = New System.Drawing.Size(46, 22)
+        Me.b_SetAppTitle.TabIndex = 5
+        Me.b_SetAppTitle.Text = "Set"
+        Me.b_SetAppTitle.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.b_SetAppTitle.UseVisualStyleBackColor = True
         '
         'cb_EnableAllAccel
         '
@@ -1248,7 +1248,7 @@ Partial Class Form1
         '
         Me.tabPage6.Controls.Add(Me.groupBox8)
         Me.tabPage6.Controls.Add(Me.btn_ShowExportDialog)
-        Me.tabPage6.Controls.Add(Me.radioButton1)
+        Me.tabPage6.Controls.Add(Me.rb_exportImages)
         Me.tabPage6.Controls.Add(Me.l_pFileNameExp)
         Me.tabPage6.Controls.Add(Me.label21)
         Me.tabPage6.Location = New System.Drawing.Point(4, 40)
@@ -1491,17 +1491,17 @@ Partial Class Form1
         Me.btn_ShowExportDialog.Text = "Show Export Dialog..."
         Me.btn_ShowExportDialog.UseVisualStyleBackColor = True
         '
-        'radioButton1
+        'rb_exportImages
         '
-        Me.radioButton1.AutoSize = True
-        Me.radioButton1.Checked = True
-        Me.radioButton1.Location = New System.Drawing.Point(30, 61)
-        Me.radioButton1.Name = "radioButton1"
-        Me.radioButton1.Size = New System.Drawing.Size(104, 17)
-        Me.radioButton1.TabIndex = 2
-        Me.radioButton1.TabStop = True
-        Me.radioButton1.Text = "Export to Images"
-        Me.radioButton1.UseVisualStyleBackColor = True
+        Me.rb_exportImages.AutoSize = True
+        Me.rb_exportImages.Checked = True
+        Me.rb_exportImages.Location = New System.Drawing.Point(30, 61)
+        Me.rb_exportImages.Name = "rb_exportImages"
+        Me.rb_exportImages.Size = New System.Drawing.Size(104, 17)
+        Me.rb_exportImages.TabIndex = 2
+        Me.rb_exportImages.TabStop = True
+        Me.rb_exportImages.Text = "Export to Images"
+        Me.rb_exportImages.UseVisualStyleBackColor = True
         '
         'l_pFileNameExp
         '

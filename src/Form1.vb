@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' </summary>
     Private WithEvents tabControl1 As System.Windows.Forms.TabControl
     Private WithEvents tabPage1 As System.Windows.Forms.TabPage
-    Private WithEvents button2 As System.Windows.Forms.Button
+    Private WithEvents b_SetAppTitle As System.Windows.Forms.Button
     Private WithEvents cb_EnableAllAccel As System.Windows.Forms.CheckBox
     Private WithEvents groupBox1 As System.Windows.Forms.GroupBox
     Private WithEvents rb_MDI As System.Windows.Forms.RadioButton

@@ -3,7 +3,7 @@ Public Class GeneralAndScriptTests
     Sub SetTitleCaptionsTheViewersNextDialog()
         Using d As New FormDriver
             d.Ctl(Of TextBox)("t_AppTitle").Text = "My Form Filler"
-            d.Raise("button2")
+            d.Raise("b_SetAppTitle")
             ' Opened with the viewer's UI, a locked file makes the viewer ask for its password.
             d.Ctl(Of TextBox)("t_OpenDocFileName").Text = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "locked.pdf")
             Assert.StartsWith("My Form Filler|", d.ClickForWindow("b_OpenDoc"))

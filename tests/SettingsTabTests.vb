@@ -5,11 +5,11 @@ Public Class SettingsTabTests
         Dim pTitle As Object = Nothing
         d.Viewer.SetProperty("View.Bars[""Menu""].Visible", 0, 0)
         d.Ctl(Of TextBox)("t_AppTitle").Text = "Saved Title"
-        d.Raise("button2")
+        d.Raise("b_SetAppTitle")
         d.Raise("b_IOSave")
         d.Viewer.SetProperty("View.Bars[""Menu""].Visible", 1, 0)
         d.Ctl(Of TextBox)("t_AppTitle").Text = "Changed Title"
-        d.Raise("button2")
+        d.Raise("b_SetAppTitle")
         Assert.True(d.Ctl(Of CheckBox)("cb_Menu").Checked)
         d.Raise("b_IOLoad")
         Assert.False(d.Ctl(Of CheckBox)("cb_Menu").Checked)
